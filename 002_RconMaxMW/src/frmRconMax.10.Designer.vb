@@ -1,0 +1,49 @@
+Partial Class frmRconMax
+	Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothAutoDestroyTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents chkGameModeSdMultiBomb As System.Windows.Forms.CheckBox
+    Friend WithEvents cbGameTypeKothKothMode As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdGameModeGetDomFfaWar As System.Windows.Forms.Button
+    Friend WithEvents cmdGameModeGetKoth As System.Windows.Forms.Button
+    Friend WithEvents cmdGameModeGetSd As System.Windows.Forms.Button
+    Friend WithEvents cmdGameModeGetSab As System.Windows.Forms.Button
+    Friend WithEvents gbSendCommand As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdSendCommand As System.Windows.Forms.Button
+    Friend WithEvents txtSendCommand As System.Windows.Forms.TextBox
+    Friend WithEvents txtManualMessageResponse As System.Windows.Forms.TextBox
+    Friend WithEvents tpWeapons As System.Windows.Forms.TabPage
+    Friend WithEvents cmdWeaponsGetAll As System.Windows.Forms.Button
+    Friend WithEvents gbWeaponsSMG As System.Windows.Forms.GroupBox
+    Friend WithEvents chkWeaponsP90 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsAK74U As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsUZI As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsSKORPION As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsMP5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdWeaponsSend As System.Windows.Forms.Button
+    Friend WithEvents gbWeaponsAssaultRifles As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeaponsGrenades As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeaponsPistols As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeaponsSniperRifles As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeaponsLMG As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeaponsShotguns As System.Windows.Forms.GroupBox
+    Friend WithEvents chkWeaponsSmoke As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsFlash As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsConcussion As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsFrag As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsDesertEagleGold As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsDesertEagle As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsUSP As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsColt45 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsBeretta As System.Windows.Forms.CheckBox
+    Friend WithEvents lblModWareFare As System.Windows.Forms.Label
+    Friend WithEvents chkWeaponsM21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsRemington700 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsBarrett As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeaponsM40A3 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmRconMax
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gbServerGeneral As System.Windows.Forms.GroupBox
+    Friend WithEvents gbMaps As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGameMode As System.Windows.Forms.GroupBox
+    Friend WithEvents gbPBUCON As System.Windows.Forms.GroupBox
+    Friend WithEvents gbServerOther As System.Windows.Forms.GroupBox
+    Friend WithEvents gbClassesPerks As System.Windows.Forms.GroupBox
+    Friend WithEvents gbLoadouts As System.Windows.Forms.GroupBox
+    Friend WithEvents gbWeapons As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSettings As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSystem As System.Windows.Forms.GroupBox
+    Friend WithEvents chkMonitorReadChat As System.Windows.Forms.CheckBox
+    Friend WithEvents tmrPBUCON As System.Windows.Forms.Timer
+    Friend WithEvents dgPBUCON As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdPBuconBannedWords As System.Windows.Forms.Button
+    Friend WithEvents tpRemoteAdmin As System.Windows.Forms.TabPage
+    Friend WithEvents gbRemoteAdmin As System.Windows.Forms.GroupBox
+    Friend WithEvents chkRemoteAdminAllow As System.Windows.Forms.CheckBox
+    Friend WithEvents dgvRemoteAdminApprovedPlayers As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdRemoteAdminApply As System.Windows.Forms.Button
+    Friend WithEvents cmdRemoteAdminDelete As System.Windows.Forms.Button
+    Friend WithEvents chkRemoteAdminAllowNextmap As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowTempBan As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowKick As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowChangeKillCam As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowChangeGameType As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowFastRestart As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoteAdminAllowBan As System.Windows.Forms.CheckBox
+    Friend WithEvents gnRemothAdminAllowedCommands As System.Windows.Forms.GroupBox
+    Friend WithEvents chkRemoteAdminAllowCallMap As System.Windows.Forms.CheckBox
+    Friend WithEvents lblModWareFare3 As System.Windows.Forms.Label
+    Friend WithEvents gbRemothAdminAprovedPlayers As System.Windows.Forms.GroupBox
+    Friend WithEvents ssDuration As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtMapsRotationLength As System.Windows.Forms.TextBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents txtPBuconQtyKick As System.Windows.Forms.TextBox
+    Friend WithEvents txtPBuconQtyWarn As System.Windows.Forms.TextBox
+    Friend WithEvents lblPBuconKicks As System.Windows.Forms.Label
+    Friend WithEvents lblPBuconWarns As System.Windows.Forms.Label
+    Friend WithEvents txtRemoteAdminCommandList As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents dgvPBuconPlayers As System.Windows.Forms.DataGridView
+    Friend WithEvents gbMessagesControls As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdPBuconKick As System.Windows.Forms.Button
+    Friend WithEvents cmdPBuconBan As System.Windows.Forms.Button
+    Friend WithEvents cmdPBuconTempBan As System.Windows.Forms.Button
+    Friend WithEvents cmdPBuconScreenShot As System.Windows.Forms.Button
+    Friend WithEvents ContextPBuconPlayers As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents KickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TempBanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

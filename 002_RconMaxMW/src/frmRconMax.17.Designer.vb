@@ -1,0 +1,53 @@
+Partial Class frmRconMax
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PBScreenShotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ApproveForRAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdPBupdate As System.Windows.Forms.Button
+    Friend WithEvents cmdPBgetVer As System.Windows.Forms.Button
+    Friend WithEvents txtPBversion As System.Windows.Forms.TextBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents cmdPBwrite As System.Windows.Forms.Button
+    Friend WithEvents PBKickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStriptxtPBkickReason As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents DurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStriptxtDuration As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ReasonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HighlightChatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chkMapAnnounceNextMap As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbNextMapAnnounceFreq As System.Windows.Forms.ComboBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents menuPBucon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdGameModeGetWar As System.Windows.Forms.Button
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeWarWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeWarNumberLives As System.Windows.Forms.TextBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeWarRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDmWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDmNumberLives As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDmRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents cmdGameModeGetDm As System.Windows.Forms.Button
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDomWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDomNumberLives As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDomRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmRconMax
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtGameModeSabNumberLives As System.Windows.Forms.TextBox
+    Friend WithEvents txtGameModeKothWaveRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothRoundSwitch As System.Windows.Forms.TextBox
+    Friend WithEvents txtGameModeKothRoundLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothNumberLives As System.Windows.Forms.TextBox
+    Friend WithEvents txtGameModeKothPlayerRespawnDelay As System.Windows.Forms.TextBox
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents cmbHeliTargetRecognition As System.Windows.Forms.ComboBox
+    Friend WithEvents txtHeliTurretSize As System.Windows.Forms.TextBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents txtHeliMaxHealth As System.Windows.Forms.TextBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents cmdHeliGet As System.Windows.Forms.Button
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents cmdHeliSend As System.Windows.Forms.Button
+    Friend WithEvents tpFtp As System.Windows.Forms.TabPage
+    Friend WithEvents menuPriority As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPriorityHigh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPriorityNormal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPriorityLow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gbFTP As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFtpFileEdit As System.Windows.Forms.TextBox
+    Friend WithEvents pbFtpScreenShot As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdFtpSaveFile As System.Windows.Forms.Button
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents txtFtpPassword As System.Windows.Forms.TextBox
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents txtFtpUserName As System.Windows.Forms.TextBox
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents txtFtpAddress As System.Windows.Forms.TextBox
+    Friend WithEvents gbConnectFtp As System.Windows.Forms.GroupBox
+    Friend WithEvents tvFtpDir As System.Windows.Forms.TreeView
+    Friend WithEvents gbFtpFileDisplay As System.Windows.Forms.GroupBox
+    Friend WithEvents iLftp As System.Windows.Forms.ImageList
+    Friend WithEvents cmbFtpServerType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents chkFtpHideFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents meneHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkSystemOutPutFtpToFile As System.Windows.Forms.CheckBox
+    Friend WithEvents menuPbuconLicence As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPbuconHideConsole As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuPbuconAutoScrole As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPbuconShowJoinLeave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPbuconShowQuickMsg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuPbuconAutoCheckIP As System.Windows.Forms.ToolStripMenuItem
+End Class

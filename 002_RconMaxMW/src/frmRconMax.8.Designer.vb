@@ -1,0 +1,55 @@
+Partial Class frmRconMax
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkServerForceUav As System.Windows.Forms.CheckBox
+    Friend WithEvents chkServerHardPoints As System.Windows.Forms.CheckBox
+    Friend WithEvents chkServerAllowArtillery As System.Windows.Forms.CheckBox
+    Friend WithEvents chkServerAllowHelicopter As System.Windows.Forms.CheckBox
+    Friend WithEvents chkServerAllowUav As System.Windows.Forms.CheckBox
+    Friend WithEvents gbGamePlayOptions As System.Windows.Forms.GroupBox
+    Friend WithEvents tpSettings As System.Windows.Forms.TabPage
+    Friend WithEvents gbUpdates As System.Windows.Forms.GroupBox
+    Friend WithEvents txtUpdates As System.Windows.Forms.TextBox
+    Friend WithEvents cmdSettingsUpdateCheck As System.Windows.Forms.Button
+    Friend WithEvents cmdSettingsUpdatesGet As System.Windows.Forms.Button
+    Friend WithEvents gbDatabase As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdCompactDB As System.Windows.Forms.Button
+    Friend WithEvents gbPunkBuster As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdPBrestart As System.Windows.Forms.Button
+    Friend WithEvents tpMaps As System.Windows.Forms.TabPage
+    Friend WithEvents gbMapRotation As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdMapRotationAddAll As System.Windows.Forms.Button
+    Friend WithEvents rbMapRotationSd As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMapRotationDm As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMapRotationWar As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMapRotationSab As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMapRotationDom As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMapRotationKoth As System.Windows.Forms.RadioButton
+    Friend WithEvents cmdMapRotationAddMap As System.Windows.Forms.Button
+    Friend WithEvents cmdMapRotationSend As System.Windows.Forms.Button
+    Friend WithEvents cmdMapRotationClear As System.Windows.Forms.Button
+    Friend WithEvents cmdMapRotationget As System.Windows.Forms.Button
+    Friend WithEvents txtMapRotation As System.Windows.Forms.TextBox
+    Friend WithEvents gbMap As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdMapLoadMap As System.Windows.Forms.Button
+    Friend WithEvents cmdMapListBoth As System.Windows.Forms.Button
+    Friend WithEvents cmdMapListStock As System.Windows.Forms.Button
+    Friend WithEvents lstMaps As System.Windows.Forms.ListBox
+    Friend WithEvents cmdMapNextMap As System.Windows.Forms.Button
+    Friend WithEvents cmdMapRestart As System.Windows.Forms.Button
+    Friend WithEvents cmdMapFastRestart As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtSystemPassword As System.Windows.Forms.TextBox
+    Friend WithEvents tpGameMode As System.Windows.Forms.TabPage
+    Friend WithEvents gbGameTpye As System.Windows.Forms.GroupBox
+    Friend WithEvents rbGameModeSearchAndDestroy As System.Windows.Forms.RadioButton
+    Friend WithEvents rbGameModeFreeForAll As System.Windows.Forms.RadioButton
+    Friend WithEvents rbGameModeWar As System.Windows.Forms.RadioButton
+    Friend WithEvents rbGameModeSabotage As System.Windows.Forms.RadioButton
+    Friend WithEvents rbGameModeDomination As System.Windows.Forms.RadioButton
+    Friend WithEvents rbGameModeHeadQuarters As System.Windows.Forms.RadioButton
+    Friend WithEvents cmdGameModeGetGameType As System.Windows.Forms.Button
+    Friend WithEvents gbGameTypeWar As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGameTypeSearchAndDestroy As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGameTypeSabotage As System.Windows.Forms.GroupBox
+End Class

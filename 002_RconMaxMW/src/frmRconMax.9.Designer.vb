@@ -1,0 +1,54 @@
+Partial Class frmRconMax
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gbGameTypeHeadQuaters As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGameTypeHeadQuarters As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGameTypeDomination As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdGameTypeSend As System.Windows.Forms.Button
+    Friend WithEvents ssWebAddress As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ssVersion As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ssTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents chkSystemAdminMessagesUse As System.Windows.Forms.CheckBox
+    Friend WithEvents tmrMaxTime As System.Windows.Forms.Timer
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDmScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDmTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeWarTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeWarScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDomTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeDomScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabHotPotato As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabDefuseTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabPlantTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabBombTimer As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabRoundSwitch As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSabScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdDefuseTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdPlantTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdBombTimer As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdRoundSwitch As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdTimeLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeSdScoreLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents txtGameModeKothSpawnTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+End Class
