@@ -113,7 +113,7 @@ Module modCreateConfig
         If Not frmRconMax.chkWeaponsUZI.Checked Then sDvarVal = "0" Else sDvarVal = "1"
         sNewStr = sNewStr & sConst & sDvarString & sDvarVal & ControlChars.CrLf
         sDvarString = "weap_allow_ak74u".PadRight(iPadding)
-        If Not frmRconMax.chkWeaponsAK47U.Checked Then sDvarVal = "0" Else sDvarVal = "1"
+        If Not frmRconMax.chkWeaponsAK74U.Checked Then sDvarVal = "0" Else sDvarVal = "1"
         sNewStr = sNewStr & sConst & sDvarString & sDvarVal & ControlChars.CrLf
         sDvarString = "weap_allow_p90".PadRight(iPadding)
         If Not frmRconMax.chkWeaponsP90.Checked Then sDvarVal = "0" Else sDvarVal = "1"
