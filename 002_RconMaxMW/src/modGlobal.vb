@@ -5,6 +5,21 @@
 Partial Module modGlobal
 
     Public Dc As New clsDataChange
+    Public LoAssaultPrim(,) As String = Loadout_Table("assault")
+    Public LoAssaultPrimAttch(,) As String = Loadout_Table("assault_attachment")
+    Public LoSpecOpsPrim(,) As String = Loadout_Table("specops")
+    Public LoSpecOpsPrimAttch(,) As String = Loadout_Table("specops_attachment")
+    Public LoHeavyGunnerPrim(,) As String = Loadout_Table("heavygunner")
+    Public LoHeavyGunnerPrimAttch(,) As String = Loadout_Table("heavygunner_attachment")
+    Public LoDemolitionsPrim(,) As String = Loadout_Table("demolitions")
+    Public LoDemolitionsPrimAttch(,) As String = Loadout_Table("demolitions_attachment")
+    Public LoSniperPrim(,) As String = Loadout_Table("sniper")
+    Public LoSniperPrimAttch(,) As String = Loadout_Table("sniper_attachment")
+    Public LoSec(,) As String = Loadout_Table("secondary")
+    Public LoSecAttch(,) As String = Loadout_Table("secondary_attachment")
+    Public LoPerk1(,) As String = Loadout_Table("perk1")
+    Public LoPerk2(,) As String = Loadout_Table("perk2")
+    Public LoPerk3(,) As String = Loadout_Table("perk3")
     Public MyBackColour As Color = Color.White
     Public RegKeyPBucon As Microsoft.Win32.RegistryKey
     Public MyBackColourDataChange As Color = Color.Yellow
