@@ -185,7 +185,7 @@ Partial Module modGlobal
         sUpdateInfoSourceFile = "rconmaxmw.txt"
         sUpdateInfoDestFile = "updateinfo.txt"
         sRconMAXWebAddress = "http://www.servertools.example/"
-        sRemoteUpdatePath = sRconMAXWebAddress & "updates/"
+        sRemoteUpdatePath = "http://www.updates.example/"
         sRconMAXUpdates = sRconMAXWebAddress & "downloads/"
         sRconMAXWikiAddress = sRconMAXWebAddress & "wiki/"
         sRconMAXDonationsWebAddress = sRconMAXWebAddress & "donate/"
