@@ -241,7 +241,7 @@ namespace ExecUpdate
             Getftppath = RemoteConfigPath;
             Getftpuser = RemoteConfigUser;
             Getftppass = RemoteConfigPassword;
-            Getpassive = EnableRemoteConfig;
+            Getpassive = RemoteConfigPassive;
             ProgressMeter = progressCurrentProgress;
             FileDownloadFTP();
         }

@@ -26,14 +26,18 @@ Public Class clsCrypto
     End Function
 
     ''' <summary>
-    ''' An empty text gives an empty result; text that is not this cipher's output throws.
+    ''' Text that is not this cipher's output with this passphrase, such as the all-zero key stored
+    ''' for an unregistered copy, gives an empty result.
     ''' </summary>
     Public Function DecryptString128Bit(ByVal sCipherText As String, ByVal sPassPhrase As String) As String
-        If sCipherText = "" Then Return ""
-        Dim bData As Byte() = Convert.FromBase64String(sCipherText)
-        Using oCipher As RijndaelManaged = Make_Cipher(sPassPhrase)
-            Return Encoding.UTF8.GetString(oCipher.CreateDecryptor().TransformFinalBlock(bData, 0, bData.Length))
-        End Using
+        Try
+            Dim bData As Byte() = Convert.FromBase64String(sCipherText)
+            Using oCipher As RijndaelManaged = Make_Cipher(sPassPhrase)
+                Return Encoding.UTF8.GetString(oCipher.CreateDecryptor().TransformFinalBlock(bData, 0, bData.Length))
+            End Using
+        Catch ex As Exception When TypeOf ex Is FormatException Or TypeOf ex Is CryptographicException
+            Return ""
+        End Try
     End Function
 
 End Class

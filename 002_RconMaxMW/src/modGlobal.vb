@@ -26,8 +26,8 @@ Partial Module modGlobal
     Public RegKeyUpdates As Microsoft.Win32.RegistryKey
     Public RegKeySystem As Microsoft.Win32.RegistryKey
     Public PBuconApprovedPlayers(3, 20) As Object
-    Public PBuconBadWords(,) As Object
-    Public RegKeyAppRoot As Microsoft.Win32.RegistryKey
+    Public PBuconBadWords(1, 0) As Object
+    Public RegKeyAppRoot As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RconMax(MW)")
     Public sPlayerMsg(7, 1) As String
     Public sPBuconFolder As String = ""
     Public dtPBucon As New DataTable
@@ -36,7 +36,7 @@ Partial Module modGlobal
     Public sAutoRestartTime As String
     Public MyDataReader As OleDb.OleDbDataReader
     Public sUserLanguage As String
-    Public PBuconGoodWords() As Object
+    Public PBuconGoodWords(0) As Object
     Public sPBuconDelim As String
     Public sPBuconRowFilter As String
     Public iPBuconProcessID As Integer
@@ -170,7 +170,7 @@ Partial Module modGlobal
     ''' user map file and the pbucon folder that the start copies into the user folder.
     ''' </summary>
     Public Sub Assign_Vairables()
-        sAppVer = Application.ProductVersion
+        sAppVer = My.Application.Info.Version.ToString(3)
         sAppPath = Application.StartupPath & "\"
         sMyDocMaxFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\RconMax(MW)\"
         sPBuconFolder = sMyDocMaxFolder & "pbucon\"
