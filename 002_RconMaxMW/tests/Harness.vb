@@ -76,6 +76,66 @@ Public Module Harness
         Next
     End Sub
 
+    Private oServer As Process
+    Public Const ServerPassword As String = "secret"
+    Public ServerPort As Integer
+    Public ServerLogFile As String
+
+    ''' <summary>
+    ''' Starts the game server stand-in once for the run, on a free port of 127.0.0.1, with two players.
+    ''' </summary>
+    Public Function GameServer() As Integer
+        If oServer Is Nothing Then
+            Dim sDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "rconmax-tests-" & Guid.NewGuid().ToString("N"))
+            IO.Directory.CreateDirectory(sDir)
+            Dim sPlayers As String = IO.Path.Combine(sDir, "players.txt")
+            IO.File.WriteAllText(sPlayers, "0 10 50 0123456789abcdef0123456789abcdef Alice" & vbLf & "1 5 80 fedcba9876543210fedcba9876543210 Bob" & vbLf)
+            ServerLogFile = IO.Path.Combine(sDir, "server.log")
+            Dim oFree As New Net.Sockets.UdpClient(0, Net.Sockets.AddressFamily.InterNetwork)
+            ServerPort = CType(oFree.Client.LocalEndPoint, Net.IPEndPoint).Port
+            oFree.Close()
+            Dim sExe As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.exe"))
+            Dim oStart As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} ""{3}"" ""{4}""", sExe, ServerPort, ServerPassword, sPlayers, ServerLogFile))
+            oStart.UseShellExecute = False
+            oStart.RedirectStandardInput = True
+            oStart.RedirectStandardOutput = True
+            oServer = Process.Start(oStart)
+            oServer.BeginOutputReadLine()
+            Thread.Sleep(1500)
+        End If
+        Return ServerPort
+    End Function
+
+    Public Sub StopGameServer()
+        If oServer IsNot Nothing AndAlso Not oServer.HasExited Then oServer.Kill()
+    End Sub
+
+    ''' <summary>What the game server stand-in has logged: every command it got.</summary>
+    Public Function ServerLog() As String
+        Using oRead As New IO.StreamReader(New IO.FileStream(ServerLogFile, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
+            Return oRead.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>A line typed on the game server stand-in's console (join, leave, say).</summary>
+    Public Sub ServerInput(ByVal sLine As String)
+        oServer.StandardInput.WriteLine(sLine)
+        oServer.StandardInput.Flush()
+    End Sub
+
+    ''' <summary>Connects the main form to the game server stand-in through the Connect tab. Call on the UI thread.</summary>
+    Public Function Connect() As frmRconMax
+        Dim f As frmRconMax = Main()
+        GameServer()
+        f.txtConnectServerName.Text = "Local"
+        f.txtConnectServerIP.Text = "127.0.0.1"
+        f.txtConnectServerPort.Text = CStr(ServerPort)
+        f.txtConnectRconPassword.Text = ServerPassword
+        Click(f.cmdConnect)
+        PumpUntil(Function() f.Text.Contains("Connected"))
+        Return f
+    End Function
+
     ''' <summary>Keeps the UI thread working (timers, replies) for the given time.</summary>
     Public Sub Pump(ByVal iMilliseconds As Integer)
         Dim dEnd As Date = Now.AddMilliseconds(iMilliseconds)
@@ -106,3 +166,22 @@ Public Module Harness
     End Sub
 
 End Module
+
+''' <summary>
+''' Every test class runs in this one collection, so the program is closed once after the last test:
+''' its server connection (whose receiving thread would keep the process alive) and the stand-in.
+''' </summary>
+<Xunit.CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements Xunit.ICollectionFixture(Of ProgramFixture)
+End Class
+
+Public Class ProgramFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Harness.Ui(Sub() modSocket.Socket_Close_Connection())
+        Harness.StopGameServer()
+    End Sub
+
+End Class

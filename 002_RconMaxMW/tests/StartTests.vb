@@ -1,6 +1,7 @@
 Imports Xunit
 Imports RconMaxMW
 
+<Collection("Program")>
 Public Class StartTests
 
     <Fact>
