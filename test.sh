@@ -12,8 +12,11 @@ xvfb-run -a -s "-screen 0 1280x1024x24" mono ~/.nuget/packages/xunit.runner.cons
 [ "${PIPESTATUS[0]}" -eq 0 ] || rc=1
 # RconMaxMW keeps its settings in the registry and its files in the documents folder: a new home
 # for the run. Its runner runs from the test output folder, which holds the program's install files.
-(cd 002_RconMaxMW/tests/bin/Debug/net48 && HOME=$(mktemp -d) xvfb-run -a -s "-screen 0 1280x1024x24" \
-  mono xunit.console.exe RconMaxMW.Tests.dll -parallel none -noappdomain) 2>&1 | tee -a "$log"
+# The program ends every other process of its own name at start: RUNNER names the runner's copy,
+# for runs side by side.
+runner=${RUNNER:-xunit.console}
+(cd 002_RconMaxMW/tests/bin/Debug/net48 && { [ "$runner" = xunit.console ] || { cp xunit.console.exe "$runner.exe"; cp xunit.console.exe.config "$runner.exe.config"; }; } &&
+  HOME=$(mktemp -d) xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner.exe" RconMaxMW.Tests.dll -parallel none -noappdomain) 2>&1 | tee -a "$log"
 [ "${PIPESTATUS[0]}" -eq 0 ] || rc=1
 # A program that ends its own process (End) would leave no summary behind: that is a failure.
 [ "$(grep -c 'Total: ' "$log")" -eq 2 ] || { echo "a test run ended before its summary"; rc=1; }
