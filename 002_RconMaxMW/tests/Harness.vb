@@ -180,7 +180,12 @@ Public Class ProgramFixture
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Harness.Ui(Sub() modSocket.Socket_Close_Connection())
+        Harness.Ui(Sub()
+                       modSocket.Socket_Close_Connection()
+                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                           f.Dispose()
+                       Next
+                   End Sub)
         Harness.StopGameServer()
     End Sub
 
