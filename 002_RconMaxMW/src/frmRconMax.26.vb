@@ -26,6 +26,11 @@ Partial Public Class frmRconMax
             Exit Sub
         End If
 
+        ' The tree's root is the FTP address; the log-in and the listing format come from the
+        ' Connect tab's FTP boxes as they stand.
+        myFtp = New clsFTP With {.UserName = txtFtpUserName.Text, .Password = txtFtpPassword.Text}
+        sFTPServerType = cmbFtpServerType.Text
+
         ' Children are cleared before reloading so a repeated double-click does not add duplicate
         ' entries.
         myNode.Nodes.Clear()
@@ -146,7 +151,7 @@ Partial Public Class frmRconMax
                         ' The node text is the name followed by the formatted size, which is why
                         ' the double-click and save handlers cut the text back at the last " (".
                         sPhrase = sPhrase2 & sPhrase3
-                        If sPhrase = "" Then
+                        If sPhrase2 = "" Then
                             'Do Nothing
                         Else
                             If sFTPAllowedTextFiles.Contains(sShortFileName) Or sShortFileName = "png" Then
@@ -189,10 +194,11 @@ Partial Public Class frmRconMax
                             If lresult = 3 Then
                                 i = X
                                 sstring = Mid(sResult, iStartBytes, i - iStartBytes).Trim
-                                ' The group is found again in the raw line so that everything
-                                ' after it keeps its original spacing, which lets names containing
-                                ' runs of spaces survive.
-                                X = InStr(sPhrase, sstring)
+                                ' The group is found again in the raw line, as its fourth field
+                                ' (the owner may bear the same name), so that everything after it
+                                ' keeps its original spacing, which lets names containing runs of
+                                ' spaces survive.
+                                X = System.Text.RegularExpressions.Regex.Match(sPhrase, "^\s*(\S+\s+){3}").Length + 1
                                 sResult = sPhrase.Remove(0, X + sstring.Length).Trim
                             End If
                         Next
