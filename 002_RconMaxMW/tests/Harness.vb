@@ -57,6 +57,7 @@ Public Module Harness
             oWatch = New System.Windows.Forms.Timer With {.Interval = 200}
             AddHandler oWatch.Tick, AddressOf Watch
             oWatch.Start()
+            Machine()
             f.Show()
             Pump(500)
         End If
@@ -74,6 +75,42 @@ Public Module Harness
                 f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer), Answer, DialogResult.OK)
             End If
         Next
+    End Sub
+
+    Public ReadOnly RepoRoot As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
+    Private oWeb As Process
+    ''' <summary>The HTTP stand-in's folder (FOLDER/host/path) and the request lines it has logged.</summary>
+    Public WebFolder As String
+    Public ReadOnly WebLog As New List(Of String)
+
+    ''' <summary>
+    ''' What the program finds on the machine at its start: the game's folder (the stand-ins in
+    ''' stubs/bin) in its registry root, and the web through the HTTP stand-in on 127.0.0.1 (the
+    ''' start checks for updates), which serves an update file that matches this version.
+    ''' </summary>
+    Private Sub Machine()
+        Dim oKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RconMax(MW)")
+        oKey.SetValue("COD4 Path", IO.Path.Combine(RepoRoot, "stubs", "bin") & "/")
+        oKey.SetValue("COD4 Exe", "iw3mp.exe")
+        WebFolder = IO.Path.Combine(IO.Path.GetTempPath(), "rconmax-web-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(WebFolder, "www.updates.example"))
+        IO.File.WriteAllText(IO.Path.Combine(WebFolder, "www.updates.example", "rconmaxmw.txt"),
+                             "appver=" & GetType(frmRconMax).Assembly.GetName().Version.ToString(3) & vbCrLf & "df=rconmaxmw0030.max" & vbCrLf)
+        Dim oFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oFree.Start()
+        Dim iPort As Integer = CType(oFree.LocalEndpoint, Net.IPEndPoint).Port
+        oFree.Stop()
+        Dim sExe As String = IO.Path.Combine(RepoRoot, "stubs", "HttpStandIn", "bin", "Debug", "net48", "HttpStandIn.exe")
+        Dim oStart As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", sExe, WebFolder, iPort))
+        oStart.UseShellExecute = False
+        oStart.RedirectStandardOutput = True
+        oWeb = Process.Start(oStart)
+        AddHandler oWeb.OutputDataReceived, Sub(o, e)
+                                                 If e.Data IsNot Nothing Then SyncLock WebLog : WebLog.Add(e.Data) : End SyncLock
+                                             End Sub
+        oWeb.BeginOutputReadLine()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & iPort)
+        PumpUntil(Function() WebLog.Count > 0)
     End Sub
 
     Private oServer As Process
@@ -108,6 +145,7 @@ Public Module Harness
 
     Public Sub StopGameServer()
         If oServer IsNot Nothing AndAlso Not oServer.HasExited Then oServer.Kill()
+        If oWeb IsNot Nothing AndAlso Not oWeb.HasExited Then oWeb.Kill()
     End Sub
 
     ''' <summary>What the game server stand-in has logged: every command it got.</summary>
