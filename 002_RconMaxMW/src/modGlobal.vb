@@ -196,6 +196,10 @@ Partial Module modGlobal
         sSponsor3Text = "Sponsor 3"
         sSponsor3WebAddress = "http://www.sponsor3.example/"
         sSystemID = MakeSystemID(True)
+        ' The game's install folder (with its closing separator) and program, kept in the program's
+        ' registry root; "xx" while unset, which disables the game menus and the local server start.
+        sCOD4Path = RegKeyAppRoot.GetValue("COD4 Path", "xx")
+        sCOD4Exe = RegKeyAppRoot.GetValue("COD4 Exe", "xx")
     End Sub
 
     ''' <summary>
