@@ -172,10 +172,13 @@ Partial Module modGlobal
     Public Sub Assign_Vairables()
         sAppVer = My.Application.Info.Version.ToString(3)
         sAppPath = Application.StartupPath & "\"
-        sMyDocMaxFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\RconMax(MW)\"
-        sPBuconFolder = sMyDocMaxFolder & "pbucon\"
+        ' The user folders end in the system's separator: their files go on other programs' command
+        ' lines (editor, game server), where Mono reads a backslash as an escape and drops it.
+        Dim cSep As Char = IO.Path.DirectorySeparatorChar
+        sMyDocMaxFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & cSep & "RconMax(MW)" & cSep
+        sPBuconFolder = sMyDocMaxFolder & "pbucon" & cSep
         sUserMap = "usermaps.txt"
-        sUserMapFolder = sMyDocMaxFolder & "usermappics\"
+        sUserMapFolder = sMyDocMaxFolder & "usermappics" & cSep
         sLocalFolderForServer = sMyDocMaxFolder
         sLocalFtpForServer = ""
         sWordFileBad = sMyDocMaxFolder & "badwords.txt"
