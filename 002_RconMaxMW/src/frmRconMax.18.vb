@@ -151,7 +151,7 @@ Partial Public Class frmRconMax
         menuExit_Click(Me, e)
     End Sub
     Private Sub COD4RunToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles COD4RunToolStripMenuItem.Click
-        menuRunCOD4ConnectPriate_Click(Me, e)
+        menuRunCOD4_Click(Me, e)
     End Sub
     Private Sub COD4ConnectToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles COD4ConnectToolStripMenuItem.Click
         menuRunCOD4Connect_Click(Me, e)

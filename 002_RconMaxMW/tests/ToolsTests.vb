@@ -21,6 +21,14 @@ Public Class ToolsTests
         Return If(IO.File.Exists(sStandInLog), IO.File.ReadAllText(sStandInLog), "")
     End Function
 
+    ''' <summary>Clicks the item and returns the line that a stand-in of stubs/bin logged for it.</summary>
+    Private Shared Function Logged(ByVal m As ToolStripItem) As String
+        Dim sLog As String = StandInLog()
+        Harness.Click(m)
+        Harness.PumpUntil(Function() StandInLog().Length > sLog.Length AndAlso StandInLog().EndsWith(vbLf))
+        Return StandInLog().Substring(sLog.Length).TrimEnd()
+    End Function
+
     Private Shared Function FreePort() As Integer
         Dim oFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         oFree.Start()
@@ -160,6 +168,91 @@ Public Class ToolsTests
         Finally
             oFtp.Kill()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Config_files_are_made_from_the_settings_and_opened_in_the_editor()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Main()
+                       Dim sLog As String = StandInLog()
+                       f.txtConnectRconPassword.Text = "cfgsecret"
+                       f.txtConnectServerPort.Text = "28999"
+                       Harness.Click(f.cmdCreateConfigServer)
+                       Harness.Click(f.cmdCreateConfigPlayers)
+                       Harness.Click(f.cmdCreateConfigWeapons)
+                       For Each sFile In {"server.cfg", "playercontrol.cfg", "weaponcontrol.cfg"}
+                           Assert.True(Harness.PumpUntil(Function() StandInLog().Substring(sLog.Length).Contains("notepad.exe " & modGlobal.sLocalFolderForServer & sFile & vbLf)))
+                       Next
+                       Dim sServer As String = IO.File.ReadAllText(modGlobal.sLocalFolderForServer & "server.cfg")
+                       Assert.Matches("set rcon_password +""cfgsecret""", sServer)
+                       Assert.Matches("set net_port +""28999""", sServer)
+                       ' My CP: the default files, from the data file.
+                       IO.File.Delete(modGlobal.sMyDocMaxFolder & "playercontrol.cfg")
+                       Harness.Click(f.cmdCpCreateConfigs)
+                       Assert.Matches("set rcon_password +""""", IO.File.ReadAllText(modGlobal.sMyDocMaxFolder & "server.cfg"))
+                       Assert.StartsWith("//RconMax(MW) Default Player Control Config File", IO.File.ReadAllText(modGlobal.sMyDocMaxFolder & "playercontrol.cfg"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Local_server_starts_from_the_command_line_then_connects_restarts_and_stops()
+        Dim iPort As Integer = FreePort()
+        Dim sServerLog As String = IO.Path.Combine(Harness.RepoRoot, "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.log")
+        Dim fStarts = Function() If(IO.File.Exists(sServerLog), IO.File.ReadAllLines(sServerLog).Count(Function(l) l.Contains("started on 127.0.0.1:" & iPort & ",")), 0)
+        Try
+            Harness.Ui(Sub()
+                           Dim f = Harness.Main()
+                           Dim sLog As String = StandInLog()
+                           ' The server's config from the Connect and Server tabs, run by +exec.
+                           f.txtConnectServerIP.Text = "127.0.0.1"
+                           f.txtConnectServerPort.Text = CStr(iPort)
+                           f.txtConnectRconPassword.Text = "cpsecret"
+                           f.txtServerHostName.Text = "My CP host"
+                           Harness.Click(f.cmdCreateConfigServer)
+                           f.txtCPnet_port.Text = CStr(iPort)
+                           f.txtCPexec.Text = modGlobal.sLocalFolderForServer & "server.cfg"
+                           f.chkCPNetPort.Checked = True
+                           f.chkCPexec.Checked = True
+                           f.chkCPDedicated.Checked = True
+                           f.cmbCPdedicated.Text = "Internet"
+                           Harness.Click(f.cmdCPUpdateCommandLine)
+                           Assert.Contains("+set dedicated 2 ", f.txtCPCommandLine.Text)
+                           Assert.Contains("+set net_port " & iPort & " ", f.txtCPCommandLine.Text)
+                           Assert.Contains("+exec " & f.txtCPexec.Text, f.txtCPCommandLine.Text)
+                           Harness.Click(f.cmdCPStartServer)
+                           Assert.True(Harness.PumpUntil(Function() StandInLog().Substring(sLog.Length).Contains("iw3mp.exe +set")))
+                           Assert.Contains(" +set dedicated 2 +set net_ip localhost +set net_port " & iPort & " +set sv_punkbuster 1 +exec " & f.txtCPexec.Text, StandInLog())
+                           Assert.True(Harness.PumpUntil(Function() fStarts() = 1, 10000))
+                           Harness.Click(f.cmdConnect)
+                           Assert.True(Harness.PumpUntil(Function() f.Text.Contains("My CP host")))
+                           Harness.Click(f.cmdCPRestartServer)
+                           Assert.True(Harness.PumpUntil(Function() fStarts() = 2, 10000))
+                           Harness.Click(f.cmdCPShutDownServer)
+                           Assert.True(Harness.PumpUntil(Function() IO.File.ReadAllLines(sServerLog).Last().EndsWith("quit")))
+                       End Sub)
+        Finally
+            ' Whatever still listens there is told to end.
+            Using u As New Net.Sockets.UdpClient()
+                Dim b As Byte() = Text.Encoding.GetEncoding(28591).GetBytes(ChrW(255) & ChrW(255) & ChrW(255) & ChrW(255) & "rcon cpsecret quit")
+                u.Send(b, b.Length, "127.0.0.1", iPort)
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Game_client_runs_plain_and_connecting_from_the_menu_and_the_tray()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim sLog As String = StandInLog()
+                       f.txtServerPassword.Text = "join"
+                       f.txtServerPrivateClientPassword.Text = "private"
+                       Dim sAt As String = " +connect 127.0.0.1:" & Harness.ServerPort
+                       Assert.Equal("iw3mp.exe", Logged(f.menuRunCOD4))
+                       Assert.Equal("iw3mp.exe" & sAt, Logged(f.menuRunCOD4Connect))
+                       Assert.Equal("iw3mp.exe +password join" & sAt, Logged(f.menuRunCOD4ConnectPassword))
+                       Assert.Equal("iw3mp.exe +password private" & sAt, Logged(f.menuRunCOD4ConnectPriate))
+                       Assert.Equal("iw3mp.exe", Logged(f.COD4RunToolStripMenuItem))
+                   End Sub)
     End Sub
 
 End Class
