@@ -697,21 +697,21 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Opens the sponsor address in Internet Explorer by name rather than in the default browser.
     ''' </summary>
-    Private Sub ssSponsor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ssSponsor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssSponsor1.Click
 
         'RUN URL
         Process.Start("IExplore.exe", sSponsor1WebAddress)
 
     End Sub
 
-    Private Sub ssSponsor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ssSponsor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssSponsor2.Click
 
         'RUN URL
         Process.Start("IExplore.exe", sSponsor2WebAddress)
 
     End Sub
 
-    Private Sub ssSponsor3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ssSponsor3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssSponsor3.Click
 
         'RUN URL
         Process.Start("IExplore.exe", sSponsor3WebAddress)

@@ -86,7 +86,8 @@ Public Module Harness
     ''' <summary>
     ''' What the program finds on the machine at its start: the game's folder (the stand-ins in
     ''' stubs/bin) in its registry root, and the web through the HTTP stand-in on 127.0.0.1 (the
-    ''' start checks for updates), which serves an update file that matches this version.
+    ''' start checks for updates), which serves an update file that matches the version the program
+    ''' gives itself (that of the entry program).
     ''' </summary>
     Private Sub Machine()
         Dim oKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("RconMax(MW)")
@@ -95,7 +96,7 @@ Public Module Harness
         WebFolder = IO.Path.Combine(IO.Path.GetTempPath(), "rconmax-web-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(IO.Path.Combine(WebFolder, "www.updates.example"))
         IO.File.WriteAllText(IO.Path.Combine(WebFolder, "www.updates.example", "rconmaxmw.txt"),
-                             "appver=" & GetType(frmRconMax).Assembly.GetName().Version.ToString(3) & vbCrLf & "df=rconmaxmw0030.max" & vbCrLf)
+                             "appver=" & Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString(3) & vbCrLf & "df=rconmaxmw0030.max" & vbCrLf)
         Dim oFree As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         oFree.Start()
         Dim iPort As Integer = CType(oFree.LocalEndpoint, Net.IPEndPoint).Port
