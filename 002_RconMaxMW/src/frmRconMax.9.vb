@@ -534,6 +534,8 @@ errH:
         MyToolTip.ShowAlways = True
         Set_Up_Player_Messages()
 
+        ' Read before the controls are set up, which show its hide-files setting.
+        Reg_Get_FTP_Info()
         Set_Up_Form_Controls()
 
         Get_Local_Map_List()
@@ -550,8 +552,6 @@ errH:
         Word_List_Good_Get_From_File()
         Reg_Auto_Message_Get()
         Reg_Get_Remote_Admin()
-
-        Reg_Get_FTP_Info()
 
 
     End Sub

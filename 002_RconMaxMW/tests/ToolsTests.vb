@@ -133,7 +133,8 @@ Public Class ToolsTests
                 Sub()
                     Dim f = Harness.Main()
                     Dim oHost As TreeNode = FtpHost(f, iPort, "UNIX")
-                    ' Files it can't open are hidden (the first start's setting) or shown.
+                    ' Files it can't open are hidden (as the box shows) or shown.
+                    Assert.Equal(modGlobal.bFtpHideFiles, f.chkFtpHideFiles.Checked)
                     If Not f.chkFtpHideFiles.Checked Then Harness.Click(f.chkFtpHideFiles)
                     Open(f, oHost)
                     Assert.Equal({"main", "pb"}, Names(oHost))
