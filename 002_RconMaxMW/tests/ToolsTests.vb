@@ -241,9 +241,13 @@ Public Class ToolsTests
                     Assert.True(Harness.PumpUntil(Function() IO.File.ReadAllLines(sServerLog).Last().EndsWith("quit")))
                 End Sub)
         Finally
-            ' Whatever still listens there is told to end.
-            Dim b As Byte() = Text.Encoding.GetEncoding(28591).GetBytes(New String(ChrW(255), 4) & "rcon cpsecret quit")
-            Call New Net.Sockets.UdpClient().Send(b, b.Length, "127.0.0.1", iPort)
+            ' A server this test started that still runs (its port on its command line) is ended.
+            For Each sProc In IO.Directory.GetDirectories("/proc")
+                Try
+                    If IO.File.ReadAllText(sProc & "/cmdline").Contains(vbNullChar & "net_port" & vbNullChar & iPort & vbNullChar) Then Process.GetProcessById(CInt(IO.Path.GetFileName(sProc))).Kill()
+                Catch ex As Exception
+                End Try
+            Next
         End Try
     End Sub
 
