@@ -172,10 +172,13 @@ Partial Module modGlobal
     Public Sub Assign_Vairables()
         sAppVer = My.Application.Info.Version.ToString(3)
         sAppPath = Application.StartupPath & "\"
-        sMyDocMaxFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\RconMax(MW)\"
-        sPBuconFolder = sMyDocMaxFolder & "pbucon\"
+        ' The user folders end in the system's separator: their files go on other programs' command
+        ' lines (editor, game server), where Mono reads a backslash as an escape and drops it.
+        Dim cSep As Char = IO.Path.DirectorySeparatorChar
+        sMyDocMaxFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & cSep & "RconMax(MW)" & cSep
+        sPBuconFolder = sMyDocMaxFolder & "pbucon" & cSep
         sUserMap = "usermaps.txt"
-        sUserMapFolder = sMyDocMaxFolder & "usermappics\"
+        sUserMapFolder = sMyDocMaxFolder & "usermappics" & cSep
         sLocalFolderForServer = sMyDocMaxFolder
         sLocalFtpForServer = ""
         sWordFileBad = sMyDocMaxFolder & "badwords.txt"
@@ -196,6 +199,10 @@ Partial Module modGlobal
         sSponsor3Text = "Sponsor 3"
         sSponsor3WebAddress = "http://www.sponsor3.example/"
         sSystemID = MakeSystemID(True)
+        ' The game's install folder (with its closing separator) and program, kept in the program's
+        ' registry root; "xx" while unset, which disables the game menus and the local server start.
+        sCOD4Path = RegKeyAppRoot.GetValue("COD4 Path", "xx")
+        sCOD4Exe = RegKeyAppRoot.GetValue("COD4 Exe", "xx")
     End Sub
 
     ''' <summary>
