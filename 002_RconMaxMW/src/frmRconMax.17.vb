@@ -12,7 +12,7 @@ Partial Public Class frmRconMax
     ''' Edit mode is cleared so a message picked in the previous group is never replaced in this
     ''' one.
     ''' </summary>
-    Private Sub lstMessagesGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lstMessagesGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstMessagesGroups.SelectedIndexChanged
 
         'SET FLAG TO FALSE , THAT WAY THE ADD MESSAGE ROUTINE WILL ALWAYS ADD A NEW MESSAGE AND DONT EDIT ONE
         bMessageEditMode = False
@@ -26,7 +26,7 @@ Partial Public Class frmRconMax
     ''' Blank names are ignored. Any reply other than "OK" from Save_New_Message_Group is shown as a
     ''' duplicate name. On success the new group is added at the end and selected.
     ''' </summary>
-    Private Sub cmdMessageGroupAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageGroupAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageGroupAdd.Click
 
         Dim strGroupName As String = ""
         Dim strReturn As String = ""
@@ -58,7 +58,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' The group list is reloaded after the delete rather than the item being removed locally.
     ''' </summary>
-    Private Sub cmdMessageGroupDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageGroupDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageGroupDelete.Click
 
         'DELETE
         Call Delete_Message_Group(lstMessagesGroups.SelectedItem)
@@ -73,7 +73,7 @@ Partial Public Class frmRconMax
     ''' iSelectID + 1, which is why that index is removed. A,B,C with C selected becomes A,C,B,C,
     ''' then A,C,B.
     ''' </summary>
-    Private Sub cmdMessageMoveUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageMoveUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageMoveUP.Click
 
         Dim iSelectID As Integer
         Dim strMessageText As String = ""
@@ -106,7 +106,7 @@ Partial Public Class frmRconMax
     ''' original still sits at iSelectID, so the original is removed there. A,B,C,D with B selected
     ''' becomes A,B,C,B,D, then A,C,B,D, with selection 2.
     ''' </summary>
-    Private Sub cmdMessageMoveDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageMoveDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageMoveDown.Click
 
         Dim iSelectID As Integer
         Dim iMesgCount As Integer
@@ -152,7 +152,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Saving needs a selected group. The button stays disabled until the list changes again.
     ''' </summary>
-    Private Sub cmdMessageSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageSave.Click
 
         'CHECK IF SOMETHING IS SELECTED
         If lstMessagesGroups.SelectedIndex < 0 Then Exit Sub
@@ -163,7 +163,7 @@ Partial Public Class frmRconMax
 
     End Sub
 
-    Private Sub cmdMessageDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageDelete.Click
 
         ' With no message selected nothing is removed.
         If lstMessagesMessage.SelectedIndex < 0 Then Exit Sub
@@ -179,7 +179,7 @@ Partial Public Class frmRconMax
     ''' at its index and removing the old. Because of the group check at the top, the later group
     ''' check always passes, so each add or edit is saved straight away and Save is left disabled.
     ''' </summary>
-    Private Sub cmdMessageNewEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessageNewEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessageNewEdit.Click
 
         'CHECK IF group has been selected
         If lstMessagesGroups.SelectedIndex < 0 Then
@@ -199,10 +199,12 @@ Partial Public Class frmRconMax
             'ENABLE SAVE BUTTON
             cmdMessageSave.Enabled = True
         Else
+            Dim iEdit As Integer = lstMessagesMessage.SelectedIndex
             'INSERT UPDATED MESSAGE
-            lstMessagesMessage.Items.Insert(lstMessagesMessage.SelectedIndex, txtMessagesNewEdit.Text.Trim)
-            'REMOVE THE ORIGONAL MESSAGE
-            lstMessagesMessage.Items.RemoveAt(lstMessagesMessage.SelectedIndex)
+            lstMessagesMessage.Items.Insert(iEdit, txtMessagesNewEdit.Text.Trim)
+            'REMOVE THE ORIGONAL MESSAGE, one place on after the insert (Mono's list box leaves the
+            'selection at the old index, so it is not read again)
+            lstMessagesMessage.Items.RemoveAt(iEdit + 1)
             'EMPTY BOX
             txtMessagesNewEdit.Text = ""
             'ENABLE SAVE BUTTON
@@ -225,7 +227,7 @@ Partial Public Class frmRconMax
     ''' Edit mode makes the next Add/Edit replace the selected message. Selecting a group or
     ''' finishing an add or edit turns it off.
     ''' </summary>
-    Private Sub lstMessagesMessage_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lstMessagesMessage_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstMessagesMessage.MouseDoubleClick
 
         'SET EDIT FLAG TO TRUE
         bMessageEditMode = True
@@ -239,7 +241,7 @@ Partial Public Class frmRconMax
     ''' Puts the ^0 colour code at the caret. Any selected text is kept, since only SelectionStart
     ''' is read. The other colour buttons do the same with their own code.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageBlack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageBlack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageBlack.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -275,7 +277,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^1.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageRed.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -306,7 +308,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^2.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageGreen.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -337,7 +339,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^3.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageYellow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageYellow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageYellow.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -368,7 +370,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^4.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageBlue.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -399,7 +401,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^5.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessageCyan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessageCyan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessageCyan.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -430,7 +432,7 @@ Partial Public Class frmRconMax
     ''' <summary>
     ''' Same insertion as the black button, with code ^6.
     ''' </summary>
-    Private Sub cmdMessagesAutoMessagePink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMessagesAutoMessagePink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMessagesAutoMessagePink.Click
 
         Dim iSelStart As Integer = 0
         Dim strSelected As String
@@ -551,7 +553,7 @@ Partial Public Class frmRconMax
 
     End Sub
 
-    Private Sub tbAutoMessage_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbAutoMessage_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbAutoMessage.Scroll
 
         Call Reg_Auto_Message_Set()
 
@@ -561,7 +563,7 @@ Partial Public Class frmRconMax
     ''' Stores the setting first, then starts or stops the rotation. An empty message list unticks
     ''' the box, so the timer never starts with nothing to send.
     ''' </summary>
-    Private Sub chkMessagesAutoSend_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkMessagesAutoSend_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMessagesAutoSend.CheckedChanged
 
         Call Reg_Auto_Message_Set()
 
@@ -633,7 +635,7 @@ Partial Public Class frmRconMax
     ''' Sends the selected message, then selects the next one, wrapping from the last back to the
     ''' first. The selection is the only position kept between ticks.
     ''' </summary>
-    Private Sub tmrAutoMessage_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmrAutoMessage_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrAutoMessage.Tick
 
         Dim iCurrentID, iTotalMsgs As Integer
         Dim strCommand As String = ""

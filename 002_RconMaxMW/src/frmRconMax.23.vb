@@ -103,7 +103,7 @@ Partial Public Class frmRconMax
         Reg_Set_PBUCON_Info("WelcomePlayer")
 
     End Sub
-    Private Sub tbAutoMessage_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbAutoMessage_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbAutoMessage.ValueChanged
         ' Shows the track bar position in the frequency box.
         txtMessageAutoFrequency.Text = tbAutoMessage.Value
     End Sub
