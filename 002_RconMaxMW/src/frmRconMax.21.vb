@@ -163,7 +163,7 @@ Partial Public Class frmRconMax
 
 #Region "Background Activity"
 
-    Private Sub cmdPlayerUnBanPlayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPlayerUnBanPlayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlayerUnBanPlayer.Click
         My.Forms.frmUnbanPlayer.ShowDialog()
     End Sub
 

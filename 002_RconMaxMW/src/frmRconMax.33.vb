@@ -1,3 +1,22 @@
+' Players tab: the Send button of the player message box (no copy of the form held a handler for it).
 Partial Public Class frmRconMax
+
+    ''' <summary>
+    ''' Sends the player message box's text to the server as a say, as the quick message does: with
+    ''' the admin name as prefix when that setting is on. A blank box sends nothing.
+    ''' </summary>
+    Private Sub cmdPlayerSendMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlayerSendMessage.Click
+
+        Dim strData As String = txtPlayerMessageText.Text.Trim
+
+        If strData = "" Then Exit Sub
+
+        If chkSettingsUseAdminNameAsPrefix.Checked And Not txtSettingsAdminName.Text.Trim = "" Then
+            Socket_Send_Message("say " & txtSettingsAdminName.Text & ":- " & strData)
+        Else
+            Socket_Send_Message("say " & strData)
+        End If
+
+    End Sub
 
 End Class
