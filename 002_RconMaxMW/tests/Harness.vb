@@ -18,6 +18,8 @@ Public Module Harness
     Private oWatch As System.Windows.Forms.Timer
     Public ReadOnly Messages As New List(Of String)
     Public SplashSeen As Boolean
+    ''' <summary>The message boxes shown while the program started (the first Main).</summary>
+    Public StartMessages As String()
     ''' <summary>The answer given to the next message boxes: OK, Yes or No.</summary>
     Public Answer As DialogResult = DialogResult.Yes
 
@@ -59,6 +61,7 @@ Public Module Harness
             oWatch.Start()
             f.Show()
             Pump(500)
+            StartMessages = Messages.ToArray()
         End If
         Return f
     End Function
@@ -71,7 +74,8 @@ Public Module Harness
             ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Dim oText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(oText Is Nothing, f.Text, CStr(oText.GetValue(f))))
-                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer), Answer, DialogResult.OK)
+                ' Mono's message box leaves DialogResult unset on some buttons (Yes), so they are matched by text too.
+                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()), Answer, DialogResult.OK)
             End If
         Next
     End Sub

@@ -18,7 +18,7 @@ Public Class StartTests
                        Assert.NotEqual("", f.cmdPlayerMsg1.Text)
                        ' Unregistered: no key is valid.
                        Assert.False(modGlobal.bRegKeyOK)
-                       Assert.Empty(Harness.Messages)
+                       Assert.Empty(Harness.StartMessages)
                    End Sub)
     End Sub
 
