@@ -752,7 +752,7 @@ Partial Public Class frmRconMax
     ''' can come up more than once. Needs at least one map in lstMaps whose code is not "xx",
     ''' otherwise the retry loop never ends.
     ''' </summary>
-    Private Sub cmdMapsLuckDip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMapsLuckDip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMapsLuckDip.Click
 
         Dim iMapListMapCount As Integer = 0
         Dim strRandomGameType As String = ""

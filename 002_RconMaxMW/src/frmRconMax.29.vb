@@ -880,7 +880,7 @@ Err_Handler:
 			Dc.GameTypeSdSpawnDelay = False
 		End If
 		If Dc.GameTypeSdNumberLives = True Then
-			Socket_Send_Message("scr_sd_playerrespawndelay " & txtGameModeSdNumberLives.Text)
+			Socket_Send_Message("scr_sd_numlives " & txtGameModeSdNumberLives.Text)
 			txtGameModeSdNumberLives.BackColor = MyBackColour
 			Dc.GameTypeSdNumberLives = False
 		End If

@@ -256,9 +256,9 @@ BadError:
 
     ''' <summary>
     ''' Only lines starting with "|" are listed. Splitting leaves an empty piece 0, so piece 1 is
-    ''' the friendly name and piece 2 the folder name, both keeping their padding spaces. Each item
-    ''' shows the folder name padded to at least 13 characters, then " - (", the friendly name and
-    ''' ")".
+    ''' the friendly name and piece 2 the folder name, both trimmed of their padding. Each item
+    ''' shows the friendly name padded to at least 13 characters, then " - (", the folder name and
+    ''' ")", as the stock entries do.
     ''' </summary>
     Public Function Read_Custom_Map_File()
         'read in users custom maps
@@ -283,7 +283,7 @@ BadError:
                 If c = 1 Then
                     'only add lines that start with a |
                     saONLY = sTemp.Split("|")
-                    sMapFriend = (saONLY(2).ToString.PadRight(13, " ") + " - (" & saONLY(1) & ")")
+                    sMapFriend = (saONLY(1).ToString.Trim.PadRight(13, " ") + " - (" & saONLY(2).ToString.Trim & ")")
                     frmRconMax.lstMaps.Items.Add(sMapFriend)
                 End If
             Loop Until sTemp Is Nothing

@@ -1,0 +1,213 @@
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+Imports Xunit
+Imports RconMaxMW
+
+''' <summary>
+''' The Maps, Game Mode, Weapons, Classes / Perks and Loadouts tabs against the game server
+''' stand-in: what the program sends is read back from the stand-in, and what another admin
+''' changes on the stand-in shows in the program after a read.
+''' </summary>
+<Collection("Program")>
+Public Class GameplayTests
+
+    Private Shared ReadOnly Weapons As String() = Split("mp5 skorpion uzi ak74u p90 m16 ak47 m4 g3 g36c m14 mp44 m1014 winchester1200 saw rpd m60e4 dragunov m40a3 barrett remington700 m21 beretta colt45 usp deserteagle deserteaglegold frag_grenade concussion_grenade flash_grenade smoke_grenade")
+    Private Shared ReadOnly Attachments As String() = Split("smg_none smg_reflex smg_silencer smg_acog assault_none assault_gl assault_reflex assault_silencer assault_acog shotgun_none shotgun_reflex shotgun_grip lmg_none lmg_reflex lmg_grip lmg_acog sniper_none sniper_acog pistol_none pistol_silencer")
+
+    ' One rcon command straight to the stand-in, as a second admin would type it; returns the reply.
+    Private Shared Function Rcon(ByVal sCommand As String) As String
+        Dim oWire As Text.Encoding = Text.Encoding.GetEncoding(28591)
+        Using u As New Net.Sockets.UdpClient("127.0.0.1", Harness.GameServer())
+            u.Client.ReceiveTimeout = 3000
+            Dim b As Byte() = New Byte() {255, 255, 255, 255}.Concat(oWire.GetBytes("rcon " & Harness.ServerPassword & " " & sCommand)).ToArray()
+            u.Send(b, b.Length)
+            Dim ep As Net.IPEndPoint = Nothing
+            Dim r As Byte() = u.Receive(ep)
+            Return oWire.GetString(r, 4, r.Length - 4)
+        End Using
+    End Function
+
+    Private Shared Function Dvar(ByVal sName As String) As String
+        Return Regex.Match(Rcon(sName), "is: ""(.*?)\^7"" default").Groups(1).Value
+    End Function
+
+    ' What the stand-in logged after the log had iFrom characters.
+    Private Shared Function Since(ByVal iFrom As Integer) As String
+        Return Harness.ServerLog().Substring(iFrom)
+    End Function
+
+    ' Types into a box key by key through its KeyPress filter, as a user does.
+    Private Shared Sub Type(ByVal t As TextBox, ByVal s As String)
+        t.Text = ""
+        For Each ch As Char In s
+            Dim e As New KeyPressEventArgs(ch)
+            Raise(t, "OnKeyPress", e)
+            If Not e.Handled Then t.Text &= ch
+        Next
+    End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal sOn As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(sOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ' Shows the stock map list and selects the map with this code.
+    Private Shared Sub Pick(ByVal f As frmRconMax, ByVal sCode As String)
+        If Not f.lstMaps.Items.Cast(Of Object).Any(Function(o) o.ToString().EndsWith("(" & sCode & ")")) Then Harness.Click(f.cmdMapListStock)
+        f.lstMaps.SelectedIndex = f.lstMaps.Items.Cast(Of Object).ToList().FindIndex(Function(o) o.ToString().EndsWith("(" & sCode & ")"))
+    End Sub
+
+    Private Shared Function Boxes(ByVal c As Control, ByVal ParamArray sPrefixes As String()) As List(Of CheckBox)
+        Dim l As New List(Of CheckBox)
+        For Each x As Control In c.Controls
+            If TypeOf x Is CheckBox AndAlso sPrefixes.Any(Function(p) x.Name.StartsWith(p)) Then l.Add(CType(x, CheckBox))
+            l.AddRange(Boxes(x, sPrefixes))
+        Next
+        Return l
+    End Function
+
+    Private Shared Sub Until(ByVal oCondition As Func(Of Boolean))
+        Assert.True(Harness.PumpUntil(oCondition))
+    End Sub
+
+    <Fact>
+    Public Sub Maps_load_next_restart_fast_restart_and_what_map()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Pick(f, "mp_backlot")
+                       Harness.Click(f.cmdMapLoadMap)
+                       Assert.Equal("mp_backlot", Dvar("mapname"))
+                       Pick(f, "mp_bog")
+                       Raise(f.pbMap, "OnDoubleClick", EventArgs.Empty)
+                       Assert.Equal("mp_bog", Dvar("mapname"))
+                       Rcon("sv_maprotationcurrent ""gametype sd map mp_strike""")
+                       Harness.Click(f.cmdMapNextMap)
+                       Assert.Equal("mp_strike", Dvar("mapname"))
+                       ' A game type waiting for the next restart takes effect with either restart.
+                       Rcon("g_gametype koth")
+                       Harness.Click(f.cmdMapRestart)
+                       Assert.Equal("koth", Dvar("g_gametype"))
+                       Rcon("g_gametype war")
+                       Harness.Click(f.cmdMapFastRestart)
+                       Assert.Equal("war", Dvar("g_gametype"))
+                       Rcon("map mp_vacant")
+                       Harness.Click(f.cmdMapsWhatMap)
+                       Until(Function() f.txtServerMapName.Text = "Vacant")
+                       Assert.EndsWith("(mp_vacant)", f.lstMaps.Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Map_picture_menu_loads_the_map_in_each_game_type()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim oTypes As New Dictionary(Of ToolStripItem, String) From {
+                           {f.DominationToolStripMenuItem, "dom"}, {f.DeathMatchToolStripMenuItem, "dm"},
+                           {f.HeadquartersToolStripMenuItem, "koth"}, {f.SabotageToolStripMenuItem, "sab"},
+                           {f.SearchAndDestroyToolStripMenuItem, "sd"}, {f.TeamDeathMatchToolStripMenuItem, "war"}}
+                       Assert.Same(f.ContextMapPic, f.pbMap.ContextMenuStrip)
+                       For Each t In oTypes
+                           Pick(f, "mp_crash")
+                           Rcon("map mp_bloc")
+                           Harness.Click(t.Key)
+                           Assert.Equal(t.Value, Dvar("g_gametype"))
+                           Assert.Equal("mp_crash", Dvar("mapname"))
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Map_list_from_stock_custom_or_both_with_the_map_picture()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim sPic As String = modGlobal.sUserMapFolder & "co_mp_cracked.png"
+                       Using b As New Drawing.Bitmap(7, 5), o As New IO.FileStream(sPic, IO.FileMode.Create)
+                           b.Save(o, Drawing.Imaging.ImageFormat.Png)
+                       End Using
+                       Harness.Click(f.cmdMapListCustom)
+                       Dim sItems = f.lstMaps.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToList()
+                       Assert.Equal({"Cracked Plaza - (co_mp_cracked)", "Unknow Map    - (xx)"}, sItems)
+                       f.lstMaps.SelectedIndex = 0
+                       Until(Function() f.pbMap.Image IsNot Nothing AndAlso f.pbMap.Image.Width = 7)
+                       Harness.Click(f.cmdMapLoadMap)
+                       Assert.Equal("co_mp_cracked", Dvar("mapname"))
+                       Harness.Click(f.cmdMapListBoth)
+                       Assert.Equal(23, f.lstMaps.Items.Count)
+                       Harness.Click(f.cmdMapListStock)
+                       Assert.Equal(22, f.lstMaps.Items.Count)
+                       Pick(f, "mp_crash")
+                       Until(Function() f.pbMap.Image.Width = Global.RconMaxMW.My.Resources.Resources.mp_crash.Width)
+                       IO.File.Delete(sPic)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Map_rotation_get_add_clear_send_with_the_remaining_length()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Rcon("sv_maprotation ""gametype war map mp_crash gametype dm map mp_bog""")
+                       Harness.Click(f.cmdMapRotationget)
+                       Until(Function() f.txtMapRotation.Text = "gametype war map mp_crash " & vbCrLf & "gametype dm map mp_bog" & vbCrLf)
+                       Harness.Click(f.cmdMapRotationClear)
+                       Assert.Equal("", f.txtMapRotation.Text)
+                       Assert.Equal("0", f.txtMapsRotationLength.Text)
+                       Pick(f, "mp_strike")
+                       Harness.Click(f.rbMapRotationSd)
+                       Harness.Click(f.cmdMapRotationAddMap)
+                       Assert.Equal("gametype sd map mp_strike ", f.txtMapRotation.Text)
+                       ' 1024 less 32, the password (6) and the rotation with one more character (26).
+                       Assert.Equal("960", f.txtMapsRotationLength.Text)
+                       Harness.Click(f.cmdMapListStock)
+                       Harness.Click(f.cmdMapRotationAddAll)
+                       Assert.Equal(22, f.txtMapRotation.Lines.Length)
+                       Harness.Click(f.cmdMapRotationSend)
+                       Assert.Equal(Regex.Replace(f.txtMapRotation.Text, "\s+", " ").Trim(), Dvar("sv_maprotation").Trim())
+                       Assert.Equal("mp_strike", Dvar("mapname"))
+                       Harness.Click(f.cmdMapRotationAddAll)
+                       Harness.Click(f.cmdMapRotationAddAll)
+                       Assert.True(CInt(f.txtMapsRotationLength.Text) < 0)
+                       Assert.Equal(Drawing.Color.Red, f.txtMapsRotationLength.BackColor)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Lucky_dip_builds_a_random_rotation_of_the_chosen_game_types()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Harness.Click(f.cmdMapListStock)
+                       For Each c In Boxes(f.gbMapsLuckDip, "chkMapsLuck")
+                           c.Checked = False
+                       Next
+                       Harness.Click(f.cmdMapsLuckDip)
+                       Assert.Contains("You need to select at lease 1 game type.", Harness.Messages)
+                       f.chkMapsLuckyDipSabotage.Checked = True
+                       f.chkMapsLuckDipWar.Checked = True
+                       f.rbMapsLuckyDip10.Checked = True
+                       Harness.Click(f.cmdMapsLuckDip)
+                       Assert.Equal(10, f.txtMapRotation.Lines.Length)
+                       Assert.All(f.txtMapRotation.Lines, Sub(s) Assert.Matches("^gametype (sab|war) map mp_[a-z_]+$", s))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Next_map_is_announced_at_the_chosen_frequency()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       f.chkMapAnnounceNextMap.Checked = False
+                       Harness.Click(f.chkMapAnnounceNextMap)
+                       Dim oMaps = modGlobal.RegKeyAppRoot.OpenSubKey("Maps")
+                       Assert.Equal("1", oMaps.GetValue("Announce Map"))
+                       f.cmbNextMapAnnounceFreq.SelectedItem = "2"
+                       Assert.Equal("120", oMaps.GetValue("Announce Freq"))
+                       Rcon("sv_maprotationcurrent ""gametype koth map mp_farm gametype dm map mp_bog""")
+                       Dim n = Harness.ServerLog().Length
+                       modGlobal.dNextMapLastAnnounced = Now.AddSeconds(-100)
+                       Harness.Pump(1500)
+                       Assert.DoesNotContain("sv_maprotationcurrent", Since(n))
+                       modGlobal.dNextMapLastAnnounced = Now.AddSeconds(-121)
+                       Until(Function() Since(n).Contains("rcon: say NEXT MAP: Downpour (HQ)"))
+                       Harness.Click(f.chkMapAnnounceNextMap)
+                       Assert.Equal("0", oMaps.GetValue("Announce Map"))
+                   End Sub)
+    End Sub
+
+End Class
