@@ -545,6 +545,16 @@ Partial Public Class frmRconMax
 
                 Dc.PerksRpg = False
 
+            ElseIf Dc.PerksSpecialGrenade = True Then
+                ssProgress.Value += 1
+                If chkPerksSpecialGrenade.Checked Then
+                    sCommand = "perk_allow_specialty_specialgrenade 1"
+                Else
+                    sCommand = "perk_allow_specialty_specialgrenade 0"
+                End If
+
+                Dc.PerksSpecialGrenade = False
+
             Else
                 Exit Do
             End If

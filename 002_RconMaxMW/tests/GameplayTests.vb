@@ -12,6 +12,8 @@ Imports RconMaxMW
 Public Class GameplayTests
 
     Private Shared ReadOnly Weapons As String() = Split("mp5 skorpion uzi ak74u p90 m16 ak47 m4 g3 g36c m14 mp44 m1014 winchester1200 saw rpd m60e4 dragunov m40a3 barrett remington700 m21 beretta colt45 usp deserteagle deserteaglegold frag_grenade concussion_grenade flash_grenade smoke_grenade")
+    Private Shared ReadOnly Classes As String() = Split("Assault SpecOps HeavyGunner Demolitions Sniper")
+    Private Shared ReadOnly Perks As String() = Split("specialty_detectexplosive specialty_extraammo specialty_fraggrenade specialty_specialgrenade specialty_parabolic specialty_gpsjammer specialty_explosivedamage specialty_bulletdamage specialty_rof specialty_fastreload specialty_armorvest specialty_holdbreath specialty_quieter specialty_longersprint specialty_pistoldeath specialty_grenadepulldeath specialty_bulletpenetration specialty_bulletaccuracy c4_mp claymore_mp rpg_mp")
     Private Shared ReadOnly Attachments As String() = Split("smg_none smg_reflex smg_silencer smg_acog assault_none assault_gl assault_reflex assault_silencer assault_acog shotgun_none shotgun_reflex shotgun_grip lmg_none lmg_reflex lmg_grip lmg_acog sniper_none sniper_acog pistol_none pistol_silencer")
 
     ' One rcon command straight to the stand-in, as a second admin would type it; returns the reply.
@@ -207,6 +209,210 @@ Public Class GameplayTests
                        Until(Function() Since(n).Contains("rcon: say NEXT MAP: Downpour (HQ)"))
                        Harness.Click(f.chkMapAnnounceNextMap)
                        Assert.Equal("0", oMaps.GetValue("Announce Map"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Game_type_query_shows_the_server_game_type()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Rcon("g_gametype sab")
+                       Rcon("map_restart")
+                       Harness.Click(f.cmdGameModeGetGameType)
+                       Until(Function() f.rbGameModeSabotage.Checked AndAlso f.txtServerGameType.Text = "Sabotage")
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Game_mode_settings_of_each_mode_are_read()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim oReads As New List(Of Tuple(Of Button, String, TextBox)) From {
+                           Tuple.Create(f.cmdGameModeGetWar, "scr_war_roundlimit", f.txtGameModeWarRoundLimit),
+                           Tuple.Create(f.cmdGameModeGetDm, "scr_dm_numlives", f.txtGameModeDmNumberLives),
+                           Tuple.Create(f.cmdGameModeGetDomFfaWar, "scr_dom_waverespawndelay", f.txtGameModeDomWaveRespawnDelay),
+                           Tuple.Create(f.cmdGameModeGetKoth, "koth_capturetime", f.txtGameModeKothCaptureTime),
+                           Tuple.Create(f.cmdGameModeGetSd, "scr_sd_bombtimer", f.txtGameModeSdBombTimer),
+                           Tuple.Create(f.cmdGameModeGetSab, "scr_sab_planttime", f.txtGameModeSabPlantTime)}
+                       Dim i = 11
+                       For Each r In oReads
+                           i += 1
+                           Rcon(r.Item2 & " " & i)
+                           Harness.Click(r.Item1)
+                           Until(Function() r.Item3.Text = CStr(i))
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Game_mode_send_sets_the_type_and_the_edited_settings_only()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Harness.Click(f.rbGameModeWar)
+                       Harness.Click(f.rbGameModeDomination)
+                       Type(f.txtGameModeWarScoreLimit, "640")
+                       Type(f.txtGameModeSdNumberLives, "3")
+                       Rcon("scr_dm_scorelimit 150")
+                       f.txtGameModeDmScoreLimit.Text = "99"
+                       Harness.Click(f.cmdGameTypeSend)
+                       Assert.Equal("dom", Dvar("g_gametype"))
+                       Assert.Equal("640", Dvar("scr_war_scorelimit"))
+                       Assert.Equal("3", Dvar("scr_sd_numlives"))
+                       ' Not typed in: not sent.
+                       Assert.Equal("150", Dvar("scr_dm_scorelimit"))
+                       Assert.Equal(modGlobal.MyBackColour, f.txtGameModeWarScoreLimit.BackColor)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Weapons_and_attachments_are_read_all_or_by_class()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim oWeapons = Boxes(f.tpWeapons, "chkWeapons")
+                       Dim oAttach = Boxes(f.tpWeapons, "chkAttachments", "chkattacments")
+                       Assert.Equal({31, 20}, {oWeapons.Count, oAttach.Count})
+                       For Each w In Weapons
+                           Rcon("weap_allow_" & w & " 0")
+                       Next
+                       For Each a In Attachments
+                           Rcon("attach_allow_" & a & " 0")
+                       Next
+                       Harness.Click(f.cmdWeaponsGetAll)
+                       Until(Function() Not oWeapons.Concat(oAttach).Any(Function(c) c.Checked))
+                       Dim oByClass As New Dictionary(Of Button, CheckBox) From {
+                           {f.cmdWeaponsGetAssultRifles, f.chkWeaponsM4}, {f.cmdWeaponsGetSniperRifles, f.chkWeaponsM21},
+                           {f.cmdWeaponsGetSMG, f.chkWeaponsUZI}, {f.cmdWeaponsGetLMG, f.chkWeaponsRPD},
+                           {f.cmdWeaponsGetShotguns, f.chkWeaponsM1014}, {f.cmdWeaponsGetPistols, f.chkWeaponsColt45},
+                           {f.cmdWeaponsGetGrenades, f.chkWeaponsSmoke}}
+                       For Each r In oByClass
+                           Rcon("weap_allow_" & Mid(r.Value.Name, 11).ToLower().Replace("smoke", "smoke_grenade") & " 1")
+                           Harness.Click(r.Key)
+                           Until(Function() r.Value.Checked)
+                       Next
+                       For Each w In Weapons
+                           Rcon("weap_allow_" & w & " 1")
+                       Next
+                       For Each a In Attachments
+                           Rcon("attach_allow_" & a & " 1")
+                       Next
+                       Harness.Click(f.cmdWeaponsGetAll)
+                       Until(Function() oWeapons.Concat(oAttach).All(Function(c) c.Checked))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Weapons_select_none_or_all_and_attachments_are_sent()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim oAttach = Boxes(f.tpWeapons, "chkAttachments", "chkattacments")
+                       Harness.Click(f.cmdWeaponsSelectAll)
+                       Harness.Click(f.cmdWeaponsDeSelectAll)
+                       Assert.DoesNotContain(Boxes(f.tpWeapons, "chkWeapons"), Function(c) c.Checked)
+                       For Each c In oAttach
+                           c.Checked = True
+                           Harness.Click(c)
+                       Next
+                       Harness.Click(f.cmdWeaponsSend)
+                       Assert.All(Weapons, Sub(w) Assert.Equal(w & "=0", w & "=" & Dvar("weap_allow_" & w)))
+                       Assert.All(Attachments, Sub(a) Assert.Equal(a & "=0", a & "=" & Dvar("attach_allow_" & a)))
+                       Harness.Click(f.cmdWeaponsSelectAll)
+                       Assert.All(Boxes(f.tpWeapons, "chkWeapons"), Sub(c) Assert.True(c.Checked))
+                       Harness.Click(f.cmdWeaponsSend)
+                       Assert.All(Weapons, Sub(w) Assert.Equal(w & "=1", w & "=" & Dvar("weap_allow_" & w)))
+                       For Each a In Attachments
+                           Rcon("attach_allow_" & a & " 1")
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Class_limits_drop_weapons_and_perks_are_read()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Rcon("class_sniper_limit 3")
+                       Rcon("class_assault_allowdrop 0")
+                       Rcon("perk_allow_specialty_fraggrenade 0")
+                       Rcon("perk_allow_specialty_rof 0")
+                       Rcon("perk_allow_specialty_quieter 0")
+                       Harness.Click(f.cmdClassLimitsGet)
+                       Until(Function() f.txtClassLimitSniper.Text = "3")
+                       Harness.Click(f.cmdClassDropWeaponsGet)
+                       Until(Function() Not f.chkClassDropWeaponAssault.Checked)
+                       Harness.Click(f.cmdPerks1Get)
+                       Until(Function() Not f.chkPerksFragGrenade.Checked)
+                       Harness.Click(f.cmdPerks2Get)
+                       Until(Function() Not f.chkPerksRof.Checked)
+                       Harness.Click(f.cmdPerks3Get)
+                       Until(Function() Not f.chkPerksQuieter.Checked)
+                       For Each c In Classes
+                           Rcon("class_" & c & "_limit 7")
+                           Rcon("class_" & c & "_allowdrop 1")
+                       Next
+                       For Each p In Perks
+                           Rcon("perk_allow_" & p & " 1")
+                       Next
+                       Harness.Click(f.cmdClassPerksGetAll)
+                       Dim oBoxes = Boxes(f.tpClassPerk, "chkPerks", "chkClassDropWeapon")
+                       Assert.Equal(26, oBoxes.Count)
+                       Until(Function() oBoxes.All(Function(b) b.Checked))
+                       Assert.All(Classes, Sub(c) Assert.Equal("7", f.Controls.Find("txtClassLimit" & c, True)(0).Text))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Class_limits_drop_weapons_and_perks_are_sent()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       For Each c In Boxes(f.tpClassPerk, "chkPerks", "chkClassDropWeapon")
+                           c.Checked = True
+                           Harness.Click(c)
+                       Next
+                       For Each c In Classes
+                           Type(CType(f.Controls.Find("txtClassLimit" & c, True)(0), TextBox), CStr(c.Length))
+                       Next
+                       Harness.Click(f.cmdClassPerksSend)
+                       Assert.All(Perks, Sub(p) Assert.Equal(p & "=0", p & "=" & Dvar("perk_allow_" & p)))
+                       Assert.All(Classes, Sub(c) Assert.Equal("0", Dvar("class_" & c & "_allowdrop")))
+                       Assert.All(Classes, Sub(c) Assert.Equal(CStr(c.Length), Dvar("class_" & c & "_limit")))
+                       For Each p In Perks
+                           Rcon("perk_allow_" & p & " 1")
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Loadouts_of_each_class_are_read_and_set_through_the_name_code_maps()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Dim sFields = Split("primary primary_attachment secondary secondary_attachment perk1 perk2 perk3")
+                       Dim sCombos = Split("Prim PrimAttach Sec SecAttch Perk1 Perk2 Perk3")
+                       ' Class: codes put on the server, the names the combos must show, and the codes the
+                       ' first entry of each combo sends.
+                       Dim oLoadouts As String()() = {
+                           New String() {"SpecOps", "p90 reflex usp silencer claymore_mp specialty_rof specialty_quieter", "P90|Red Dot|USP|Silencer|Claymore|ROF|Quieter", "mp5"},
+                           New String() {"Assault", "ak47 gl deserteagle none specialty_null specialty_armorvest specialty_holdbreath", "AK47|Launcher|Desert Eagle|None|<Attachment>|Armor Vest|Hold Breath", "m16"},
+                           New String() {"HeavyGunner", "m60e4 grip colt45 none specialty_null specialty_fastreload specialty_pistoldeath", "M60E4|Grip|M1911|None|<Attachment>|Fast Reload|Pistol Death", "saw"},
+                           New String() {"Demolitions", "m1014 reflex beretta silencer specialty_extraammo specialty_gpsjammer specialty_parabolic", "M1014|Red Dot|M9|Silencer|Extra Ammo|GPS Jammer|Parabolic", "winchester1200"},
+                           New String() {"Sniper", "barrett acog deserteaglegold none specialty_detectexplosive specialty_explosivedamage specialty_grenadepulldeath", "Barrett|Scope|Golden Desert Eagle|None|Detect Explosive|Explosive Damage|Grenade Pull Death", "m40a3"}}
+                       f.chkLoRestartMap.Checked = True
+                       For Each l In oLoadouts
+                           Dim sClass = l(0).ToLower()
+                           Dim oCombos = sCombos.Select(Function(c) CType(f.Controls.Find("cmbLo" & l(0) & c, True)(0), ComboBox)).ToList()
+                           For i = 0 To 6
+                               Rcon("class_" & sClass & "_" & sFields(i) & " " & Split(l(1))(i))
+                           Next
+                           Harness.Click(f.Controls.Find("cmdLo" & l(0) & "Get", True)(0))
+                           Dim sNames = l(2).Split("|"c)
+                           Until(Function() oCombos.Select(Function(c) c.Text).SequenceEqual(sNames))
+                           For Each c In oCombos
+                               c.SelectedIndex = 0
+                           Next
+                           Dim n = Harness.ServerLog().Length
+                           Harness.Click(f.Controls.Find("cmdLo" & l(0) & "Set", True)(0))
+                           Assert.Equal({l(3), "none", "beretta", "none", "specialty_specialgrenade", "specialty_bulletdamage", "specialty_longersprint"},
+                                        sFields.Select(Function(x) Dvar("class_" & sClass & "_" & x)))
+                           Assert.Contains("rcon: fast_restart", Since(n))
+                       Next
                    End Sub)
     End Sub
 
