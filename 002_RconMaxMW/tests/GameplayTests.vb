@@ -67,6 +67,11 @@ Public Class GameplayTests
         Return l
     End Function
 
+    ' The program said this in a message box; the box's text is taken off the list.
+    Private Shared Sub Said(ByVal sText As String)
+        Assert.True(Harness.Messages.Remove(sText), sText)
+    End Sub
+
     Private Shared Sub Until(ByVal oCondition As Func(Of Boolean))
         Assert.True(Harness.PumpUntil(oCondition))
     End Sub
@@ -180,7 +185,7 @@ Public Class GameplayTests
                            c.Checked = False
                        Next
                        Harness.Click(f.cmdMapsLuckDip)
-                       Assert.Contains("You need to select at lease 1 game type.", Harness.Messages)
+                       Said("You need to select at lease 1 game type.")
                        f.chkMapsLuckyDipSabotage.Checked = True
                        f.chkMapsLuckDipWar.Checked = True
                        f.rbMapsLuckyDip10.Checked = True
@@ -413,6 +418,30 @@ Public Class GameplayTests
                                         sFields.Select(Function(x) Dvar("class_" & sClass & "_" & x)))
                            Assert.Contains("rcon: fast_restart", Since(n))
                        Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Nothing_is_sent_without_a_map_an_edit_or_a_full_loadout()
+        Harness.Ui(Sub()
+                       Dim f = Harness.Connect()
+                       Harness.Click(f.cmdMapRotationget)
+                       Harness.Pump(500)
+                       Dim n = Harness.ServerLog().Length
+                       Harness.Click(f.cmdMapRotationSend)
+                       Pick(f, "mp_crash")
+                       f.lstMaps.SelectedIndex = -1
+                       Harness.Click(f.cmdMapLoadMap)
+                       Harness.Click(f.cmdMapRotationAddMap)
+                       Harness.Click(f.cmdMapListCustom)
+                       f.lstMaps.SelectedIndex = f.lstMaps.Items.Count - 1
+                       Harness.Click(f.cmdMapLoadMap)
+                       f.cmbLoSniperPerk2.SelectedIndex = -1
+                       Harness.Click(f.cmdLoSniperSet)
+                       Assert.DoesNotMatch("rcon: (map|sv_maprotation|class_)", Since(n))
+                       Said("Please select a map.")
+                       Said("Please select the map that is to be added to the rotation")
+                       Said("You must select a value for each item.")
                    End Sub)
     End Sub
 
