@@ -394,7 +394,9 @@ Public Class frmBannedWords
 
     Private Sub dgvBannedWords_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvBadWords.CellEnter
         ' This fires on every cell in the row, including the word cell, so a new row gets "CW" as
-        ' soon as it is entered.
+        ' soon as it is entered. Under Mono a row of the bound grid can have no data row behind it
+        ' (the new-row placeholder, a row being added), and setting its value then throws.
+        If dgvBadWords.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
         If IsDBNull(dgvBadWords.Item(1, e.RowIndex).Value) Then
             dgvBadWords.Item(1, e.RowIndex).Value = "CW"
         End If
@@ -415,8 +417,9 @@ Public Class frmBannedWords
             myColumnComboBox.Items.Add("TI")
             myColumnComboBox.Items.Add("BI")
 
-            ' The default is set before the swap so the value is already one of the combo's items.
-            If dgvBadWords.Item(1, e.RowIndex).Value = "" Then
+            ' The default is set before the swap so the value is already one of the combo's items
+            ' (only on a row with a data row behind it, see CellEnter).
+            If dgvBadWords.Rows(e.RowIndex).DataBoundItem IsNot Nothing AndAlso (IsDBNull(dgvBadWords.Item(1, e.RowIndex).Value) OrElse dgvBadWords.Item(1, e.RowIndex).Value = "") Then
                 dgvBadWords.Item(1, e.RowIndex).Value = "CW"
             End If
             dgvBadWords.Item(1, e.RowIndex) = myColumnComboBox
