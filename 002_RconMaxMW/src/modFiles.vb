@@ -371,10 +371,9 @@ err: 'if error close file
         oFile = New FileStream(sWordFileBad, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim sr As StreamReader = New StreamReader(oFile, System.Text.Encoding.Default)
 
-        ' ControlChars.CrLf is passed where a Char is expected, so only the carriage return splits
-        ' the text. The line feed left at the start of each following piece is removed by the Trim
-        ' below.
-        lBadWordsAll = sr.ReadToEnd().Split(ControlChars.CrLf)
+        ' The text is split on the line feed, which ends the lines written on every platform; a
+        ' carriage return left at the end of a piece is removed by the Trim below.
+        lBadWordsAll = sr.ReadToEnd().Split(ControlChars.Lf)
 
         sr.Close()
         oFile.Close()
@@ -453,7 +452,7 @@ err: 'if error close file
         oFile = New FileStream(sWordFileGood, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim sr As StreamReader = New StreamReader(oFile, System.Text.Encoding.Default)
 
-        lBadWordsAll = sr.ReadToEnd().Split(ControlChars.CrLf)
+        lBadWordsAll = sr.ReadToEnd().Split(ControlChars.Lf)
 
         sr.Close()
 
