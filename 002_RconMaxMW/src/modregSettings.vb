@@ -929,6 +929,7 @@ Module modregSettings
         ' The stored text is converted implicitly here, so a non-numeric value raises
         ' InvalidCastException. The same applies to Warn At and Kick At below.
         iPBUCONReadFreq = sMyString
+        frmRconMax.tmrPBUCON.Interval = iPBUCONReadFreq * 1000
 
         ' ****************************************************************
         ' SHOW LICENSE AGREEMENT
