@@ -71,7 +71,9 @@ Public Module Harness
             ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Dim oText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(oText Is Nothing, f.Text, CStr(oText.GetValue(f))))
-                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer), Answer, DialogResult.OK)
+                ' Mono's message box buttons set the result in their Click, not through DialogResult:
+                ' the button is known by its text.
+                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()), Answer, DialogResult.OK)
             End If
         Next
     End Sub
