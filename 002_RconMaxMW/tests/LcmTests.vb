@@ -38,6 +38,8 @@ Public Class LcmTests
                     Process.GetProcessById(modGlobal.iPBuconProcessID).Kill()
                 Catch ex As ArgumentException
                 End Try
+                ' As before the monitor was started, for the tests that follow.
+                modGlobal.iPBuconProcessID = 0
             End Sub)
         End Sub
     End Class
