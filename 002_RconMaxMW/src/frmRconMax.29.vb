@@ -15,7 +15,9 @@ Partial Public Class frmRconMax
     'Sub that connects to a server when an item is pressed in the list box.
     Private Sub lstConnectServers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstConnectServers.DoubleClick
         'Connect if we double click on the listbox
-        Me.cmdConnect_Click(Me, e)
+        ' Posted, so it runs after the list's own SelectedIndexChanged that follows the double
+        ' click, which would otherwise clear the server details the connect has just taken.
+        Me.BeginInvoke(New EventHandler(AddressOf cmdConnect_Click), Me, e)
     End Sub
 
     'Modified to help check connection on clicks

@@ -377,11 +377,10 @@ Partial Public Class frmRconMax
     Friend WithEvents nudAutoRestartMinutes As System.Windows.Forms.NumericUpDown
 
     ''' <summary>
-    ''' This field is declared without New, so it is Nothing until assigned. A TextBox with
-    ''' AutoCompleteSource set to CustomSource suggests from whichever collection is assigned to its
-    ''' AutoCompleteCustomSource. Adding the same string twice keeps both entries.
+    ''' A TextBox with AutoCompleteSource set to CustomSource suggests from whichever collection is
+    ''' assigned to its AutoCompleteCustomSource. Adding the same string twice keeps both entries.
     ''' </summary>
-    Public AutoCompleteForSendCommand As AutoCompleteStringCollection
+    Public AutoCompleteForSendCommand As New AutoCompleteStringCollection
     ''' <summary>
     ''' A Date field starts as Date.MinValue. If it is read before a connection sets it, Now minus
     ''' this value gives a span of more than 700,000 days. Date carries no time zone, so a span that

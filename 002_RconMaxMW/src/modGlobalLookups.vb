@@ -245,14 +245,12 @@ Partial Module modGlobal
 
     ''' <summary>
     ''' Waits a quarter of a second after an rcon send so commands do not reach the server too
-    ''' quickly; the window keeps processing its messages and timers meanwhile.
+    ''' quickly. The window handles no messages meanwhile, so the replies are shown after the
+    ''' handler that sent the commands has finished (the send-command box and the double-click
+    ''' connect set their state after sending).
     ''' </summary>
     Public Sub DelayMe()
-        Dim swDelay As System.Diagnostics.Stopwatch = System.Diagnostics.Stopwatch.StartNew()
-        Do While swDelay.ElapsedMilliseconds < iDelayMeMilliseconds
-            System.Windows.Forms.Application.DoEvents()
-            System.Threading.Thread.Sleep(10)
-        Loop
+        System.Threading.Thread.Sleep(iDelayMeMilliseconds)
     End Sub
 
 #End Region
