@@ -724,7 +724,7 @@ Partial Public Class frmRconMax
     ''' a separator, so it must end in one. The first-time flag makes the output routine open the
     ''' file on its first write.
     ''' </summary>
-    Private Sub chkSystemOutPutToFile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkSystemOutPutToFile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSystemOutPutToFile.CheckedChanged
 
         'CHECK
         If chkSystemOutPutToFile.Checked = True Then

@@ -248,6 +248,7 @@ LocalErr:
         If bAdminOutputToFile = True And bAdminOutputToFileFirstTime = True Then
 
             sErrMsg = OutPut_To_Text_File("Server: " & sServerIP & ":" & sServerPort, sAdminOutputFileName)
+            bAdminOutputToFileFirstTime = False
 
             If Not sErrMsg = "OK" Then
 
