@@ -587,7 +587,6 @@ Partial Public Class frmRconMax
 
         Select Case e.KeyChar
             Case "0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c, ControlChars.Back
-                Dc.ServerMinPing = True
                 txtServerOtherGravity.BackColor = MyBackColourDataChange
             Case Else
                 ' Handled = True discards the key, so it never reaches the text box.
