@@ -71,7 +71,8 @@ Public Module Harness
             ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Dim oText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(oText Is Nothing, f.Text, CStr(oText.GetValue(f))))
-                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer), Answer, DialogResult.OK)
+                ' Mono's Yes button carries no DialogResult (its No button says Cancel): the text tells.
+                f.DialogResult = If(f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = Answer OrElse b.Text = Answer.ToString()), Answer, DialogResult.OK)
             End If
         Next
     End Sub
@@ -181,6 +182,9 @@ Public Class ProgramFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Harness.Ui(Sub()
+                       ' Replies still on their way are taken first: the socket thread hands each
+                       ' one to the form and waits, and would fail on a closed form.
+                       Harness.Pump(1000)
                        modSocket.Socket_Close_Connection()
                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                            f.Dispose()
