@@ -160,6 +160,8 @@ Public Class ServerTests
             Assert.Equal(iTitles + 1, ConnectedWindows())
         Finally
             If Not oChild.HasExited Then oChild.Kill()
+            oChild.WaitForExit()
+            IO.Directory.Delete(sChildHome, True)
         End Try
     End Sub
 
@@ -342,6 +344,7 @@ Public Class ServerTests
         Finally
             Harness.Answer = DialogResult.Yes
             If Not oServer.HasExited Then oServer.Kill()
+            IO.File.Delete(sLog)
             Harness.Ui(Sub() Harness.Connect())
         End Try
     End Sub
