@@ -224,6 +224,9 @@ Public Class ProgramFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Harness.Ui(Sub()
+                       ' Replies still on their way are taken first: the socket thread hands each
+                       ' one to the form and waits, and would fail on a closed form.
+                       Harness.Pump(1000)
                        modSocket.Socket_Close_Connection()
                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                            f.Dispose()
