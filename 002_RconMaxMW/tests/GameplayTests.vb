@@ -439,6 +439,7 @@ Public Class GameplayTests
             Sub()
                 Dim f = Harness.Connect()
                 Harness.Click(f.cmdMapRotationget)
+                Harness.PumpUntil(Function() Not modGlobal.Dc.MapRotationChanges)
                 Harness.Pump(500)
                 Dim n = Harness.ServerLog().Length
                 Harness.Click(f.cmdMapRotationSend)
