@@ -1,4 +1,0 @@
-Partial Public Class frmRconMax
-    Inherits System.Windows.Forms.Form
-
-End Class
