@@ -236,7 +236,8 @@ Partial Module modGlobal
     End Sub
 
     ''' <summary>
-    ''' Starts the dedicated server program from the game's install folder with the given command line.
+    ''' Starts the game's program (the dedicated server, or the client from the game menus) from its
+    ''' install folder with the given command line.
     ''' </summary>
     Public Sub Launch_Server(ByVal sCommandLine As String)
         Dim oStart As New ProcessStartInfo(sCOD4Path & sCOD4Exe, sCommandLine)
