@@ -78,24 +78,19 @@ Public Class frmBannedWords
     End Sub
 #Region "Load Word Lists From Arrays"
     Private Sub Goog_Word_List_Load_From_Array()
-        Dim MyTable As New DataTable
-        Dim MyColumn As DataColumn
-        Dim myrow As DataRow
         Dim x As Integer = 0
         Dim sCommand As String = ""
         Dim sType As String = ""
 
         x = 0
 
-        MyColumn = New DataColumn
-        MyColumn.ColumnName = "Good Word"
-        MyTable.Clear()
-
-        MyTable.Columns.Add(MyColumn)
+        ' The words are the grid's own rows, not a bound DataTable: Mono's grid bound to a table
+        ' loses a word typed into its new row, or ends the program on Enter there.
+        dgvGoodWords.Rows.Clear()
+        If dgvGoodWords.Columns.Count = 0 Then dgvGoodWords.Columns.Add("Good Word", "Good Word")
         ' Nothing and whitespace-only entries are skipped, so the empty slot left by an empty save
         ' does not become a row.
         For x = 0 To PBuconGoodWords.Length - 1
-            myrow = MyTable.NewRow()
             If PBuconGoodWords(x) Is Nothing Then
                 sCommand = ""
             Else
@@ -103,38 +98,30 @@ Public Class frmBannedWords
             End If
 
             If sCommand.Trim.Length > 0 Then
-                myrow("Good Word") = sCommand
-
-                MyTable.Rows.Add(myrow)
+                dgvGoodWords.Rows.Add(sCommand)
             End If
         Next
 
-        dgvGoodWords.DataSource = MyTable
         dgvGoodWords.AllowUserToAddRows = True
 
         dgvGoodWords.Columns("Good Word").Width = 150
     End Sub
     Private Sub Bad_Word_List_Load_From_Array()
-        Dim MyTable As New DataTable
-        Dim MyColumn As DataColumn, myRow As DataRow, myColumnComboBox As DataGridViewComboBoxCell
+        Dim myColumnComboBox As DataGridViewComboBoxCell
         Dim x As Integer = 0, myDataGridView As DataGridViewRow
         Dim sCommand As String = "", sType As String = ""
 
         x = 0
 
-        MyColumn = New DataColumn
-        MyColumn.ColumnName = "Bad Word"
-        MyTable.Clear()
-
-        MyTable.Columns.Add(MyColumn)
-
-        MyColumn = New DataColumn
-        MyColumn.ColumnName = "Ban Type"
-        MyTable.Columns.Add(MyColumn)
+        ' The grid's own rows, as in the good-word list.
+        dgvBadWords.Rows.Clear()
+        If dgvBadWords.Columns.Count = 0 Then
+            dgvBadWords.Columns.Add("Bad Word", "Bad Word")
+            dgvBadWords.Columns.Add("Ban Type", "Ban Type")
+        End If
 
         ' Dimension 0 holds the word and type, and dimension 1 indexes the entries.
         For x = 0 To PBuconBadWords.GetLength(1) - 1
-            myRow = MyTable.NewRow()
             If PBuconBadWords(0, x) Is Nothing Then
                 sCommand = ""
             Else
@@ -146,14 +133,10 @@ Public Class frmBannedWords
                 sType = CStr(PBuconBadWords(1, x))
             End If
             If sCommand.Trim.Length > 0 And sType.Trim.Length > 0 Then
-                myRow("Bad Word") = sCommand
-                myRow("Ban Type") = sType
-
-                MyTable.Rows.Add(myRow)
+                dgvBadWords.Rows.Add(sCommand, sType)
             End If
         Next
 
-        dgvBadWords.DataSource = MyTable
         dgvBadWords.AllowUserToAddRows = True
         ' Rows are sorted by word before the combo cells are placed, so the cell indexes below
         ' match the sorted row order.
@@ -172,9 +155,11 @@ Public Class frmBannedWords
             myColumnComboBox.Items.Add("TI")
             myColumnComboBox.Items.Add("BI")
 
-            ' Column 1 is "Ban Type". The bound value stays in the DataTable, but a value not
+            ' Column 1 is "Ban Type". The row's type is put into the new cell, but a value not
             ' among these five items cannot be shown by the combo cell.
+            sType = dgvBadWords(1, myDataGridView.Index).Value
             dgvBadWords(1, myDataGridView.Index) = myColumnComboBox
+            dgvBadWords(1, myDataGridView.Index).Value = sType
         Next
 
     End Sub
@@ -197,7 +182,8 @@ Public Class frmBannedWords
 
         For Each myDataGridView In dgvGoodWords.Rows
             i = myDataGridView.Index
-            ' The grid is bound to a DataTable, so empty cells hold DBNull rather than Nothing.
+            ' An empty cell holds Nothing, which CStr turns into "" (DBNull would come from a bound
+            ' DataTable).
             If IsDBNull(dgvGoodWords.Item("Good Word", i).Value) Then
                 myValue = ""
             Else
@@ -394,9 +380,7 @@ Public Class frmBannedWords
 
     Private Sub dgvBannedWords_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvBadWords.CellEnter
         ' This fires on every cell in the row, including the word cell, so a new row gets "CW" as
-        ' soon as it is entered. Under Mono a row of the bound grid can have no data row behind it
-        ' (the new-row placeholder, a row being added), and setting its value then throws.
-        If dgvBadWords.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
+        ' soon as it is entered.
         If IsDBNull(dgvBadWords.Item(1, e.RowIndex).Value) Then
             dgvBadWords.Item(1, e.RowIndex).Value = "CW"
         End If
@@ -417,9 +401,9 @@ Public Class frmBannedWords
             myColumnComboBox.Items.Add("TI")
             myColumnComboBox.Items.Add("BI")
 
-            ' The default is set before the swap so the value is already one of the combo's items
-            ' (only on a row with a data row behind it, see CellEnter).
-            If dgvBadWords.Rows(e.RowIndex).DataBoundItem IsNot Nothing AndAlso (IsDBNull(dgvBadWords.Item(1, e.RowIndex).Value) OrElse dgvBadWords.Item(1, e.RowIndex).Value = "") Then
+            ' The swap drops the value set here, and CellEnter, which runs next, sets the
+            ' default again in the combo cell.
+            If dgvBadWords.Item(1, e.RowIndex).Value = "" Then
                 dgvBadWords.Item(1, e.RowIndex).Value = "CW"
             End If
             dgvBadWords.Item(1, e.RowIndex) = myColumnComboBox

@@ -268,21 +268,41 @@ Public Class LcmTests
 
     ' 43 banned words: the form and the filter
 
+    ''' <summary>xdotool's words for a click on a grid's new row.</summary>
+    Private Shared Function ClickNewRow(g As DataGridView) As String
+        Dim pt = g.PointToScreen(g.GetCellDisplayRectangle(0, g.NewRowIndex, False).Location + New Drawing.Size(20, 8))
+        Return String.Format("mousemove {0} {1} click 1", pt.X, pt.Y)
+    End Function
+
     <Fact>
     Public Sub The_banned_words_form_saves_words_and_settings_to_its_files_and_the_registry()
         Harness.Ui(Sub()
             Dim f = Harness.Main()
             Dim oErr As New List(Of Exception)
-            ' Words as the grids' rows (Mono's bound grid loses a typed new row), settings as typed and clicked.
+            Dim iRows() As Integer = {}
+            modGlobal.PBuconBadWords = New Object(,) {{"smeg"}, {"KI"}}
+            modGlobal.PBuconGoodWords = New Object(0) {}
+            modFiles.Word_List_Bad_Save_To_File()
+            modFiles.Word_List_Good_Save_To_File()
+            ' Words typed into the grids' new rows (a new bad word takes CW), settings as typed and clicked.
             WhenShown(Of frmBannedWords)(Sub(b)
-                b.dgvBadWords.CurrentCell = b.dgvBadWords.Item(0, b.dgvBadWords.NewRowIndex)
-                CType(b.dgvBadWords.DataSource, DataTable).Rows.Add("smeg", "KI")
-                CType(b.dgvBadWords.DataSource, DataTable).Rows.Add("frak", "CW")
-                CType(b.dgvGoodWords.DataSource, DataTable).Rows.Add("fraktal")
-                b.txtPBuconWarning.Text = "mind your words"
-                b.rbBannedWordsTempBan.PerformClick()
-                If Not b.chkPBuconInstantKick.Checked Then Harness.Click(b.chkPBuconInstantKick)
-                Harness.Click(b.cmdOK1)
+                ' Real keys, sent while the dialog's own loop runs, as a user types them.
+                Dim sKeys = {ClickNewRow(b.dgvBadWords), "type --delay 50 frak", "key Return", ClickNewRow(b.dgvGoodWords), "type --delay 50 fraktal", "key Return"}
+                Threading.Tasks.Task.Run(Sub()
+                    For Each sArgs In sKeys
+                        Process.Start("xdotool", sArgs).WaitForExit()
+                        Threading.Thread.Sleep(300)
+                    Next
+                    b.BeginInvoke(Sub()
+                        b.txtPBuconWarning.Text = "mind your words"
+                        b.rbBannedWordsTempBan.PerformClick()
+                        If Not b.chkPBuconInstantKick.Checked Then Harness.Click(b.chkPBuconInstantKick)
+                        Harness.Click(b.cmdOK1)
+                    End Sub)
+                    ' A grid that failed the keys may leave the dialog open: closed unsaved, the test fails.
+                    Threading.Thread.Sleep(10000)
+                    b.BeginInvoke(Sub() If b.Visible AndAlso iRows.Length = 0 Then b.Close())
+                End Sub)
             End Sub, oErr)
             Harness.Click(f.cmdPBuconBannedWords)
             Assert.Empty(oErr)
@@ -296,6 +316,13 @@ Public Class LcmTests
             Assert.Equal("tempban", RegPBucon("Kick Type"))
             Assert.Equal("1", RegPBucon("Instant Kick"))
             Assert.Equal("mind your words", modGlobal.sPBuconWarningMessage)
+            ' Opened again, the form shows the saved words and a new row in each grid.
+            WhenShown(Of frmBannedWords)(Sub(b)
+                iRows = {b.dgvBadWords.Rows.Count, b.dgvGoodWords.Rows.Count}
+                Harness.Click(b.cmdOK1)
+            End Sub, oErr)
+            Harness.Click(f.cmdPBuconBannedWords)
+            Assert.Equal({3, 2}, iRows)
         End Sub)
     End Sub
 
