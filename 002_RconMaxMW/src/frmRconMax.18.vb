@@ -9,7 +9,7 @@ Partial Public Class frmRconMax
     ''' This is the key filter for the Dom spawn delay box. The same pattern repeats for each
     ''' numeric game mode field in this region, and each field has its own Dc flag.
     ''' </summary>
-    Private Sub txtGameModeDomSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGameModeDomSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtGameModeDomSpawnDelay.KeyPress
         Select Case e.KeyChar
             ' Only digits, the minus sign and Backspace get through. The minus sign is accepted at
             ' any position in the text.
@@ -25,7 +25,7 @@ Partial Public Class frmRconMax
                 e.Handled = True
         End Select
     End Sub
-    Private Sub txtGameModeDmSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGameModeDmSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtGameModeDmSpawnDelay.KeyPress
         Select Case e.KeyChar
             ' This is the same filter as the Dom spawn delay box; the change is recorded under
             ' Dc.GameTypeDmSpawnDelay.
@@ -36,7 +36,7 @@ Partial Public Class frmRconMax
                 e.Handled = True
         End Select
     End Sub
-    Private Sub txtGameModeWarSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGameModeWarSpawnDelay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtGameModeWarSpawnDelay.KeyPress
         Select Case e.KeyChar
             ' This is the same filter as the Dom spawn delay box; the change is recorded under
             ' Dc.GameTypeWarSpawnDelay.

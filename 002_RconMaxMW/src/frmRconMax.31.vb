@@ -11,6 +11,27 @@ Partial Public Class frmRconMax
         Me.txtServerLocation.BackColor = MyBackColourDataChange
     End Sub
 
+    ' The text boxes take any character, so these only mark the value as changed.
+    Private Sub txtServerEmail_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerEmail.KeyPress
+        Dc.ServerEmail = True
+        txtServerEmail.BackColor = MyBackColourDataChange
+    End Sub
+
+    Private Sub txtServerHostName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerHostName.KeyPress
+        Dc.ServerHostName = True
+        txtServerHostName.BackColor = MyBackColourDataChange
+    End Sub
+
+    Private Sub txtServerMaps_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerMaps.KeyPress
+        Dc.ServerMaps = True
+        txtServerMaps.BackColor = MyBackColourDataChange
+    End Sub
+
+    Private Sub txtServerWebsite_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerWebsite.KeyPress
+        Dc.ServerWebsite = True
+        txtServerWebsite.BackColor = MyBackColourDataChange
+    End Sub
+
     ''' <summary>
     ''' Reads the game-play options that cmdServerOtherSend sends, in the same order; the replies
     ''' fill the check boxes and clear their change flags.
