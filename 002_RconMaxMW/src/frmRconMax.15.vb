@@ -722,7 +722,7 @@ Partial Public Class frmRconMax
             End If
             If Dc.AttachmentsShotgunRedDot = True Then
                 ssProgress.Value = ssProgress.Value + 1
-                If chkAttachmentsSMGRedDot.Checked = False Then
+                If chkAttachmentsShotgunRedDot.Checked = False Then
                     sFunctions = "attach_allow_shotgun_reflex 0"
                 Else
                     sFunctions = "attach_allow_shotgun_reflex 1"

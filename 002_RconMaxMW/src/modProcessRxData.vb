@@ -1073,7 +1073,7 @@ PlayerData:
                             Else
                                 frmRconMax.chkAttachmentsSMGScope.Checked = True
                             End If
-                            Dc.AttachmentsSMGSilencer = False
+                            Dc.AttachmentsSMGScope = False
 
                         Case LCase("attach_allow_smg_silencer")
                             If Value = 0 Then

@@ -265,8 +265,8 @@ Public Class GameplayTests
                 Harness.Click(f.rbGameModeWar)
                 Harness.Click(f.rbGameModeDomination)
                 Type(f.txtGameModeWarScoreLimit, "640")
-                ' Rounds, lives and wave delays of each mode, and two more of HQ.
-                Dim sBoxes As New List(Of String) From {"KothPlayerRespawnDelay|koth_playerrespawndelay", "KothRoundSwitch|koth_roundswitch"}
+                ' Rounds, lives and wave delays of each mode, two more of HQ and the DM spawn delay.
+                Dim sBoxes As New List(Of String) From {"KothPlayerRespawnDelay|koth_playerrespawndelay", "KothRoundSwitch|koth_roundswitch", "DmSpawnDelay|dm_playerrespawndelay"}
                 For Each m In Split("War Dm Dom Sab Sd Koth")
                     sBoxes.AddRange({m & "RoundLimit|" & m & "_roundlimit", m & "NumberLives|" & m & "_numlives", m & "WaveRespawnDelay|" & m & "_waverespawndelay"})
                 Next
@@ -316,6 +316,10 @@ Public Class GameplayTests
                     Harness.Click(r.Key)
                     Until(Function() r.Value.Checked)
                 Next
+                ' What was read is not sent back over another admin's later change.
+                Rcon("attach_allow_smg_acog 1")
+                Harness.Click(f.cmdWeaponsSend)
+                Assert.Equal("1", Dvar("attach_allow_smg_acog"))
             End Sub)
     End Sub
 
@@ -328,13 +332,14 @@ Public Class GameplayTests
                 Harness.Click(f.cmdWeaponsSelectAll)
                 Harness.Click(f.cmdWeaponsDeSelectAll)
                 Assert.DoesNotContain(Boxes(f.tpWeapons, "chkWeapons"), Function(c) c.Checked)
+                ' Each box is clicked; only the shotgun Red Dot ends ticked.
                 For Each c In oAttach
-                    c.Checked = True
+                    c.Checked = c IsNot f.chkAttachmentsShotgunRedDot
                     Harness.Click(c)
                 Next
                 Harness.Click(f.cmdWeaponsSend)
                 Assert.All(Weapons, Sub(w) Assert.Equal(w & "=0", w & "=" & Dvar("weap_allow_" & w)))
-                Assert.All(Attachments, Sub(a) Assert.Equal(a & "=0", a & "=" & Dvar("attach_allow_" & a)))
+                Assert.All(Attachments, Sub(a) Assert.Equal(a & "=" & If(a = "shotgun_reflex", 1, 0), a & "=" & Dvar("attach_allow_" & a)))
                 Harness.Click(f.cmdWeaponsSelectAll)
                 Assert.All(Boxes(f.tpWeapons, "chkWeapons"), Sub(c) Assert.True(c.Checked))
                 Harness.Click(f.cmdWeaponsSend)
