@@ -114,11 +114,16 @@ Partial Public Class frmRconMax
 #Region "Form Notify System Tray"
     Private Sub NotifyMax_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyMax.MouseDoubleClick
         If Me.WindowState = FormWindowState.Minimized Then
-            Me.Visible = True
-            ' Setting WindowState to Normal below raises Resize again, which takes the splitter
-            ' branch, so txtPbuconResize must hold a number here as well.
-            Me.Show()
+            ' The state is restored before the form is shown, or Resize would hide the still
+            ' minimized form again; under Mono the window manager restores it a moment later.
+            ' Setting WindowState to Normal raises Resize, which takes the splitter branch, so
+            ' txtPbuconResize must hold a number here as well.
             Me.WindowState = FormWindowState.Normal
+            Do While Me.WindowState = FormWindowState.Minimized
+                Application.DoEvents()
+            Loop
+            Me.Visible = True
+            Me.Show()
         End If
     End Sub
     Private Sub frmRconMax_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
@@ -140,9 +145,12 @@ Partial Public Class frmRconMax
         ' This is the same restore sequence as the tray icon double-click. A form that is hidden
         ' but not minimized is left as it is.
         If Me.WindowState = FormWindowState.Minimized Then
+            Me.WindowState = FormWindowState.Normal
+            Do While Me.WindowState = FormWindowState.Minimized
+                Application.DoEvents()
+            Loop
             Me.Visible = True
             Me.Show()
-            Me.WindowState = FormWindowState.Normal
         End If
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click

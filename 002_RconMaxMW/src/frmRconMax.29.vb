@@ -961,6 +961,9 @@ Err_Handler:
 			txtConnectServerIP.Enabled = False
 			txtConnectServerPort.Enabled = False
 			txtConnectRconPassword.Enabled = False
+			' The time since cmdConnect_Click set dConnectTime, in the label's own form.
+			Dim tsDuration As TimeSpan = Now.Subtract(dConnectTime)
+			ssDuration.Text = tsDuration.Days & "d " & tsDuration.Hours & "h " & tsDuration.Minutes & "m " & tsDuration.Seconds & "s"
 			If bShowBallonTip = True Then
 				' The tray text and balloon include the address and port being used.
 				NotifyMax.ShowBalloonTip(5000, "RconMax(MW)", "Connected " & sServerIP & ":" & sServerPort, ToolTipIcon.Info)

@@ -233,12 +233,12 @@ Module modregSettings
         sAppPriority = sMyString
 
         ' Get the system key for this application
-        sMyString = RegKeySystem.GetValue("Reg key")
-        ' Registry value names are not case-sensitive, so "Reg key" here and "Reg Key" in
-        ' Reg_Save_System_Settings address the same value.
+        sMyString = RegKeySystem.GetValue("Reg Key")
+        ' The same value name as in Reg_Save_System_Settings: under Mono registry value names
+        ' are case-sensitive.
         If sMyString Is Nothing Or sMyString = "" Then
             sMyString = "000000000000000000000000000000000000"
-            RegKeySystem.SetValue("Reg key", sMyString)
+            RegKeySystem.SetValue("Reg Key", sMyString)
         End If
         sSystemKey = sMyString
 

@@ -10,6 +10,8 @@ Public Class ConnectTests
                        Dim f = Harness.Connect()
                        Assert.Contains("set g_rconmax 1", Harness.ServerLog())
                        Assert.Contains("Connected", f.Text)
+                       ' The status bar counts the connection's time up.
+                       Assert.True(Harness.PumpUntil(Function() f.ssDuration.Text Like "0d 0h 0m [1-9]s"))
                    End Sub)
     End Sub
 

@@ -399,6 +399,13 @@ Public Class ToolsTests
                 Harness.Click(f.cmdRegKeyClear)
                 Assert.Equal("", f.txtSystemKey.Text)
                 Assert.Equal("IExplore.exe " & sRconMAXDonationsWebAddress, Logged(Sub() Harness.Click(f.cmdRegKeyRegister)))
+                ' A stored key is the one the next start reads, and it is still refused there.
+                sSystemKey = "ABCD-1234-EFGH"
+                Reg_Save_System_Settings()
+                Reg_Get_System_Settings()
+                Assert.Equal("ABCD-1234-EFGH", sSystemKey)
+                Is_Reg_Key_OK()
+                Assert.False(bRegKeyOK)
             End Sub)
     End Sub
 
@@ -457,36 +464,25 @@ Public Class ToolsTests
             End Sub)
     End Sub
 
-    ''' <summary>
-    ''' Xvfb runs no window manager: this plays its part as an EWMH window manager does. It marks the
-    ''' window hidden when the user minimises it, and drops the mark when the window withdraws
-    ''' (the program hides it), so that showing it again shows it.
-    ''' </summary>
-    Private Shared Sub WindowManager(ByVal f As Form, ByVal bMinimised As Boolean)
-        Dim tHwnd As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
-        Dim oHwnd As Object = tHwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {f.Handle})
-        Dim iWindow As IntPtr = tHwnd.GetField("whole_window", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(oHwnd)
-        Process.Start(New ProcessStartInfo("xprop", "-id " & iWindow.ToInt64() & If(bMinimised, " -f _NET_WM_STATE 32a -set _NET_WM_STATE _NET_WM_STATE_HIDDEN", " -remove _NET_WM_STATE")) With {.UseShellExecute = False}).WaitForExit()
-        Harness.Pump(300)
-    End Sub
-
     <Fact>
     Public Sub Tray_takes_the_minimised_window_restores_it_and_exits()
         Harness.Ui(
             Sub()
                 Dim f = Harness.Main()
-                WindowManager(f, True)
-                Assert.True(Harness.PumpUntil(Function() Not f.Visible))
-                WindowManager(f, False)
-                Raise(f.NotifyMax, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
-                Harness.Pump(300)
-                Assert.True(f.Visible)
-                WindowManager(f, True)
-                Assert.True(Harness.PumpUntil(Function() Not f.Visible))
-                WindowManager(f, False)
-                Harness.Click(f.RestoreToolStripMenuItem)
-                Harness.Pump(300)
-                Assert.True(f.Visible)
+                ' Xvfb runs no window manager; minimising is real under one.
+                Dim oWm = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
+                Try
+                    Harness.Pump(1000)
+                    For Each a As Action In {Sub() Raise(f.NotifyMax, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)),
+                                             Sub() Harness.Click(f.RestoreToolStripMenuItem)}
+                        f.WindowState = FormWindowState.Minimized
+                        Assert.True(Harness.PumpUntil(Function() Not f.Visible))
+                        a()
+                        Assert.True(Harness.PumpUntil(Function() f.Visible AndAlso f.WindowState = FormWindowState.Normal))
+                    Next
+                Finally
+                    oWm.Kill()
+                End Try
                 ' Exit ends the program through Application.Exit; here it is seen and refused,
                 ' so that the other tests keep the program.
                 Dim lReasons As New List(Of CloseReason)
