@@ -3,7 +3,8 @@ Partial Public Class frmRconMax
 
     ''' <summary>
     ''' Sends the player message box's text to the server as a say, as the quick message does: with
-    ''' the admin name as prefix when that setting is on. A blank box sends nothing.
+    ''' the admin name (ADMIN when it is blank) as prefix when that setting is on. A blank box sends
+    ''' nothing.
     ''' </summary>
     Private Sub cmdPlayerSendMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlayerSendMessage.Click
 
@@ -11,8 +12,11 @@ Partial Public Class frmRconMax
 
         If strData = "" Then Exit Sub
 
-        If chkSettingsUseAdminNameAsPrefix.Checked And Not txtSettingsAdminName.Text.Trim = "" Then
-            Socket_Send_Message("say " & txtSettingsAdminName.Text & ":- " & strData)
+        Dim strTemp As String = "ADMIN"
+        If Not txtSettingsAdminName.Text.Trim = "" Then strTemp = txtSettingsAdminName.Text
+
+        If chkSettingsUseAdminNameAsPrefix.Checked Then
+            Socket_Send_Message("say " & strTemp & ":- " & strData)
         Else
             Socket_Send_Message("say " & strData)
         End If

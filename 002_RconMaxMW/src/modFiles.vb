@@ -264,7 +264,7 @@ BadError:
         'read in users custom maps
 
         Dim sfilepath As String = sMyDocMaxFolder & sUserMap
-        Dim oRead As StreamReader = New StreamReader(sfilepath)
+        Dim oRead As StreamReader
         Dim sTemp As String = ""
         Dim c As Integer = 0
         Dim saONLY As Object()
@@ -275,6 +275,7 @@ BadError:
         '| Cracked Plaza                            | co_mp_cracked                          | 24         |
 
         If File.Exists(sfilepath) Then
+            oRead = New StreamReader(sfilepath)
             Do
                 sTemp = oRead.ReadLine
                 ' At end of file ReadLine returns Nothing and InStr on Nothing gives 0, so the
@@ -287,9 +288,9 @@ BadError:
                     frmRconMax.lstMaps.Items.Add(sMapFriend)
                 End If
             Loop Until sTemp Is Nothing
+            oRead.Close()
         End If
 
-        oRead.Close()
         Return "OK"
 
     End Function

@@ -147,6 +147,17 @@ Public Class GameplayTests
                 Pick(f, "mp_crash")
                 Until(Function() f.pbMap.Image.Width = Global.RconMaxMW.My.Resources.Resources.mp_crash.Width)
                 IO.File.Delete(sPic)
+                ' Without usermaps.txt Custom lists only the unknown map and Both only the stock maps.
+                Dim sMaps As String = modGlobal.sMyDocMaxFolder & modGlobal.sUserMap
+                IO.File.Move(sMaps, sMaps & ".off")
+                Try
+                    Harness.Click(f.cmdMapListCustom)
+                    Assert.Equal(1, f.lstMaps.Items.Count)
+                    Harness.Click(f.cmdMapListBoth)
+                    Assert.Equal(22, f.lstMaps.Items.Count)
+                Finally
+                    IO.File.Move(sMaps & ".off", sMaps)
+                End Try
             End Sub)
     End Sub
 

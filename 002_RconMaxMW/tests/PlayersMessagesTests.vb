@@ -508,6 +508,9 @@ Public Class PlayersMessagesTests
                 f.txtPlayerMessageText.Text = "behave"
                 Harness.Click(f.cmdPlayerSendMessage)
                 Assert.True(Harness.PumpUntil(Function() Sent(i).Contains("say Sarge:- behave")))
+                f.txtSettingsAdminName.Text = ""
+                Harness.Click(f.cmdPlayerSendMessage)
+                Assert.True(Harness.PumpUntil(Function() Sent(i).Contains("say ADMIN:- behave")))
             Finally
                 f.chkSettingsUseAdminNameAsPrefix.Checked = False
                 f.txtSettingsAdminName.Text = sName
