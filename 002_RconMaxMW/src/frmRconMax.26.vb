@@ -28,7 +28,9 @@ Partial Public Class frmRconMax
 
         ' The tree's root is the FTP address; the log-in and the listing format come from the
         ' Connect tab's FTP boxes as they stand.
-        myFtp = New clsFTP With {.UserName = txtFtpUserName.Text, .Password = txtFtpPassword.Text}
+        myFtp = New clsFTP
+        myFtp.UserName = txtFtpUserName.Text
+        myFtp.Password = txtFtpPassword.Text
         sFTPServerType = cmbFtpServerType.Text
 
         ' Children are cleared before reloading so a repeated double-click does not add duplicate

@@ -38,7 +38,7 @@ Partial Public Class frmRconMax
     ''' </summary>
     Private Sub cmdServerOtherGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdServerOtherGet.Click
         Dim sSendResult As String = ""
-        ssProgress.ForeColor = Drawing.Color.Red
+        ssProgress.ForeColor = Color.Red
         ssProgress.Value = 0
         ssProgress.Minimum = 0
         ssProgress.Maximum = 9
@@ -64,7 +64,7 @@ Partial Public Class frmRconMax
             Socket_Send_Message("scr_game_forceuav")
         End If
         ssProgress.Value = 0
-        ssProgress.ForeColor = Drawing.Color.LawnGreen
+        ssProgress.ForeColor = Color.LawnGreen
         ssProgress.Value = ssProgress.Maximum
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class frmRconMax
     ''' reply (modProcessRxData) says the next map to the players and stamps the time again.
     ''' </summary>
     Private Sub tmrMaxTime_AnnounceNextMap(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMaxTime.Tick
-        If bNextMapAnnounce AndAlso iAmConnected = 1 AndAlso DateDiff(DateInterval.Second, dNextMapLastAnnounced, Now) >= iNextMapAnnounceFreq Then
+        If bNextMapAnnounce And iAmConnected = 1 And DateDiff(DateInterval.Second, dNextMapLastAnnounced, Now) >= iNextMapAnnounceFreq Then
             dNextMapLastAnnounced = Now
             Socket_Send_Message("sv_maprotationcurrent")
         End If

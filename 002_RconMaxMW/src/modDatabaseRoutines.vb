@@ -205,16 +205,11 @@ Partial Module modDatabase
     End Sub
 
     ''' <summary>
-    ''' Deletes the ping samples of one player, by name; "" deletes them all.
+    ''' Deletes the ping samples of every player; the caller passes "" for the name.
     ''' </summary>
     Public Sub Delete_Player_Average_Ping(ByVal sPlayerName As String)
 
-        If sPlayerName = "" Then
-            MyCommand = New OleDb.OleDbCommand("DELETE FROM PlayerAveragePing", MyConnection)
-        Else
-            MyCommand = New OleDb.OleDbCommand("DELETE FROM PlayerAveragePing WHERE PlayerName = @PlayerName", MyConnection)
-            MyCommand.Parameters.AddWithValue("@PlayerName", sPlayerName)
-        End If
+        MyCommand = New OleDb.OleDbCommand("DELETE FROM PlayerAveragePing", MyConnection)
         MyCommand.ExecuteNonQuery()
 
     End Sub

@@ -1,7 +1,6 @@
 Imports System.Collections.Concurrent
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports RconMaxMW
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>

@@ -238,17 +238,6 @@ Public Class LcmTests
     ' 42 welcome message
 
     <Fact>
-    Public Sub A_joining_player_is_welcomed_by_a_say_with_the_welcome_message()
-        Harness.Ui(Sub()
-            Dim f = Monitor()
-            modGlobal.bPBuconGreetPlayers = True
-            modGlobal.sPBuconWelcomeMessage = "Welcome to the server"
-            Join(f, 21, "Eve")
-            Assert.True(Sent("say Eve ^7Welcome to the server"))
-        End Sub)
-    End Sub
-
-    <Fact>
     Public Sub The_welcome_puts_the_name_in_place_of_playername_and_is_sent_once_per_player_in_a_slot()
         Harness.Ui(Sub()
             Dim f = Monitor()

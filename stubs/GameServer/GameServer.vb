@@ -245,7 +245,7 @@ Module GameServer
                 i += 1
             Loop
             Select Case LCase(sCmd)
-                Case "+set", "+seta", "+sets"
+                Case "+set"
                     If lArgs.Count >= 1 Then
                         Set_Dvar(lArgs(0), String.Join(" ", lArgs.GetRange(1, lArgs.Count - 1).ToArray()), True)
                     End If
@@ -864,7 +864,7 @@ Module GameServer
         End If
 
         Select Case LCase(sWord)
-            Case "set", "seta", "sets"
+            Case "set"
                 Dim iName As Integer = sRest.IndexOf(" "c)
                 If sRest = "" Then
                     lOut.Add("USAGE: set <variable> <value>")
@@ -892,13 +892,11 @@ Module GameServer
                 lOut.AddRange(Kick_Name(sRest, "kick", False))
             Case "onlykick"
                 lOut.AddRange(Kick_Name(sRest, "onlykick", False))
-            Case "tempbanuser"
-                lOut.AddRange(Kick_Name(sRest, "tempbanuser", False))
             Case "banuser"
                 lOut.AddRange(Kick_Name(sRest, "banuser", True))
             Case "unbanuser"
                 lOut.AddRange(Unban(sRest))
-            Case "map", "devmap"
+            Case "map"
                 If sRest = "" Then
                     lOut.Add("USAGE: map <mapname>")
                 Else
