@@ -142,16 +142,9 @@ Partial Public Class frmRconMax
         End If
     End Sub
     Private Sub RestoreToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
-        ' This is the same restore sequence as the tray icon double-click. A form that is hidden
-        ' but not minimized is left as it is.
-        If Me.WindowState = FormWindowState.Minimized Then
-            Me.WindowState = FormWindowState.Normal
-            Do While Me.WindowState = FormWindowState.Minimized
-                Application.DoEvents()
-            Loop
-            Me.Visible = True
-            Me.Show()
-        End If
+        ' This runs the restore sequence of the tray icon double-click. A form that is hidden but
+        ' not minimized is left as it is.
+        NotifyMax_MouseDoubleClick(sender, Nothing)
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' The tray menu items forward to the main menu handlers with the form as sender, so both
