@@ -1,4 +1,4 @@
-' Maps and Game Mode: the timed next-map announcement and the game-mode settings the older send lacks (issue 6).
+' Maps and Game Mode: the timed next-map announcement and the game-mode settings the older send lacks.
 Partial Public Class frmRconMax
 
     ''' <summary>

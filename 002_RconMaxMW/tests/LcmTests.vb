@@ -163,7 +163,7 @@ Public Class LcmTests
         modGlobal.bPBuconInstantKick = False
     End Sub
 
-    ' 39 start the monitor
+    ' Start the monitor
 
     <Fact>
     Public Sub Start_PBUCON_registers_a_UCON_login_writes_the_ini_and_starts_pbucon_after_the_licence()
@@ -184,7 +184,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 40 my IP and port
+    ' My IP and port
 
     <Fact>
     Public Sub Get_my_IP_asks_the_my_IP_page_and_saves_the_answer()
@@ -212,7 +212,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 41 chat, joins and leaves
+    ' Chat, joins and leaves
 
     <Fact>
     Public Sub Chat_joins_and_leaves_fill_the_chat_grid_and_the_player_slots()
@@ -235,7 +235,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 42 welcome message
+    ' Welcome message
 
     <Fact>
     Public Sub The_welcome_puts_the_name_in_place_of_playername_and_is_sent_once_per_player_in_a_slot()
@@ -255,7 +255,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 43 banned words: the form and the filter
+    ' Banned words: the form and the filter
 
     ''' <summary>xdotool's words for a click on a grid's new row.</summary>
     Private Shared Function ClickNewRow(g As DataGridView) As String
@@ -387,7 +387,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 44 the player grid's actions
+    ' The player grid's actions
 
     <Fact>
     Public Sub Grid_actions_take_a_screenshot_highlight_the_player_and_PB_kick_with_minutes_and_reason()
@@ -441,7 +441,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 45 remote admin by chat
+    ' Remote admin by chat
 
     ''' <summary>Approves the player in a slot through the grid's menu and returns the approved grid's row.</summary>
     Private Shared Function Approve(f As frmRconMax, iSlot As Integer) As DataGridViewRow
@@ -507,7 +507,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 46 chat archive and player-count stats
+    ' Chat archive and player-count stats
 
     <Fact>
     Public Sub Chat_is_archived_to_the_day_file_and_the_player_count_to_the_stats_file()
@@ -529,7 +529,7 @@ Public Class LcmTests
         End Sub)
     End Sub
 
-    ' 48 the LCM menu's view options
+    ' The LCM menu's view options
 
     <Fact>
     Public Sub Show_join_leave_and_show_quick_msg_filter_the_chat_grid_and_the_licence_opens_in_the_editor()
