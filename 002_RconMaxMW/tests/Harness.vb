@@ -135,7 +135,7 @@ Public Module Harness
             Dim oFree As New Net.Sockets.UdpClient(0, Net.Sockets.AddressFamily.InterNetwork)
             ServerPort = CType(oFree.Client.LocalEndPoint, Net.IPEndPoint).Port
             oFree.Close()
-            Dim sExe As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.exe"))
+            Dim sExe As String = IO.Path.Combine(RepoRoot, "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.exe")
             Dim oStart As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} ""{3}"" ""{4}""", sExe, ServerPort, ServerPassword, sPlayers, ServerLogFile))
             oStart.UseShellExecute = False
             oStart.RedirectStandardInput = True

@@ -48,7 +48,7 @@ Public Class LcmTests
     Private Shared iMyPort As Integer
 
     Private Shared Function Stubs(sPath As String) As String
-        Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs", sPath))
+        Return IO.Path.Combine(Harness.RepoRoot, "stubs", sPath)
     End Function
 
     ''' <summary>Puts the editor stand-in on PATH, logging to this class's file.</summary>
@@ -250,7 +250,7 @@ Public Class LcmTests
             Harness.Pump(500)
             Dim sLog = Harness.ServerLog()
             Assert.Contains("rcon: say Hi Fay ^7 have fun", sLog)
-            Assert.Equal(1, sLog.Split(CChar(vbLf)).Count(Function(l) l.Contains("say Hi Fay")))
+            Assert.Equal(1, sLog.Split(ControlChars.Lf).Count(Function(l) l.Contains("say Hi Fay")))
             modGlobal.sPBuconWelcomeMessage = "Welcome to the server"
         End Sub)
     End Sub
@@ -368,7 +368,7 @@ Public Class LcmTests
             Assert.True(Read(f, Function() Rows("C", "Hal").Count = 2))
             Assert.Equal("KI", Rows("C", "Hal")(1)("Bad"))
             Assert.True(Sent("clientkick 41"))
-            Assert.Equal(1, Harness.ServerLog().Split(CChar(vbLf)).Count(Function(l) l.EndsWith("rcon: clientkick 41")))
+            Assert.Equal(1, Harness.ServerLog().Split(ControlChars.Lf).Count(Function(l) l.EndsWith("rcon: clientkick 41")))
             modGlobal.bPBuconInstantKick = False
         End Sub)
     End Sub
@@ -502,7 +502,7 @@ Public Class LcmTests
             Assert.True(Read(f, Function() Rows("C", "Mabel").Count = 2))
             Assert.True(Sent("onlykick ""Lou"""))
             Dim sSince = Harness.ServerLog().Substring(Harness.ServerLog().IndexOf("stdin: join 53 Mabel"))
-            Assert.Equal(1, sSince.Split(CChar(vbLf)).Count(Function(l) l.Contains("rcon: onlykick ")))
+            Assert.Equal(1, sSince.Split(ControlChars.Lf).Count(Function(l) l.Contains("rcon: onlykick ")))
             Assert.DoesNotContain("rcon: fast_restart", sSince)
         End Sub)
     End Sub

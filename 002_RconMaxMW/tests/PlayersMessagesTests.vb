@@ -93,7 +93,7 @@ Public Class PlayersMessagesTests
 
     ''' <summary>The editor stand-in on PATH, writing to STANDIN_LOG (kept when the run set one).</summary>
     Private Shared Function StandInLog() As String
-        Dim sBin As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "bin"))
+        Dim sBin As String = IO.Path.Combine(Harness.RepoRoot, "stubs", "bin")
         Dim sPath As String = Environment.GetEnvironmentVariable("PATH")
         If Not sPath.Split(IO.Path.PathSeparator).Contains(sBin) Then Environment.SetEnvironmentVariable("PATH", sBin & IO.Path.PathSeparator & sPath)
         If String.IsNullOrEmpty(Environment.GetEnvironmentVariable("STANDIN_LOG")) Then

@@ -316,7 +316,7 @@ Public Class ServerTests
         Dim iPort As Integer = CType(oFree.Client.LocalEndPoint, Net.IPEndPoint).Port
         oFree.Close()
         Dim sLog As String = IO.Path.GetTempFileName()
-        Dim sExe As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.exe"))
+        Dim sExe As String = IO.Path.Combine(Harness.RepoRoot, "stubs", "GameServer", "bin", "Debug", "net48", "GameServer.exe")
         Dim oServer As Process = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1} secret """" ""{2}""", sExe, iPort, sLog)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         oServer.BeginOutputReadLine()
         Threading.Thread.Sleep(1500)
