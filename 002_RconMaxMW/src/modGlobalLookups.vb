@@ -63,8 +63,7 @@ Partial Module modGlobal
         End Select
 
         If sItems = "" Then
-            Dim saNone(1, -1) As String
-            Return saNone
+            Return New String(1, -1) {}
         End If
 
         Dim saItems() As String = sItems.Split(";"c)
