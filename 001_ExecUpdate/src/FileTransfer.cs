@@ -20,7 +20,7 @@ namespace ExecUpdate
 			ftppath = ftppath.Replace("//","/");
 
 			// Update Progress Bar
-			CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+			CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 
 			try
 				{
@@ -39,9 +39,9 @@ namespace ExecUpdate
 							// BytesTotal / FileSize * 100 = % Complete
 							PercentDone = Convert.ToInt32(ftpclient.BytesTotal * 100 / ftpclient.FileSize);
 							// Increment Progress Bar
-							CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+							CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 							}
-							CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+							CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 						}
 					// Disconnect After Finished
 					ftpclient.Disconnect();
@@ -151,7 +151,7 @@ namespace ExecUpdate
 			int PercentDone = 0;
 
 			// Update Progress Bar
-			CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+			CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 
 			try
 				{
@@ -170,7 +170,7 @@ namespace ExecUpdate
 							// BytesTotal / FileSize * 100 = % Complete
 							PercentDone = Convert.ToInt32(ftpclient.BytesTotal * 100 / ftpclient.FileSize);
 							// Increment Progress Bar
-							CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+							CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 							}
 						}// end directory check
 					// Disconnect After Finished
@@ -200,7 +200,7 @@ namespace ExecUpdate
 			int PercentDone = 0;
 
 			// Update Progress Bar
-			CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+			CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 
 			try
 				{
@@ -222,7 +222,7 @@ namespace ExecUpdate
 								// BytesTotal / FileSize * 100 = % Complete
 								PercentDone = Convert.ToInt32(ftpclient.BytesTotal * 100 / ftpclient.FileSize);
 								// Increment Progress Bar
-								CallBack.UpdateProgressGUI(Convert.ToInt32(PercentDone),ProgressMeter);
+								CallBack.UpdateProgressGUI(PercentDone,ProgressMeter);
 								}
 							CallBack.LogWriter(filename+" Upload Complete");
 							// end foreach
@@ -355,7 +355,7 @@ namespace ExecUpdate
 							{
 							ftpclient.RemoveFile(s.Substring(s.LastIndexOf(" ")+1));
 							totaladdedpercent = totaladdedpercent + addedpercent;
-							CallBack.UpdateProgressGUI(Convert.ToInt32(totaladdedpercent),ProgressMeter);
+							CallBack.UpdateProgressGUI(totaladdedpercent,ProgressMeter);
 							}
 						}// end directory check
 					// Disconnect After Finished
