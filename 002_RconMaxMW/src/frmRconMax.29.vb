@@ -150,7 +150,6 @@ Partial Public Class frmRconMax
         Dim arrPlayers(5) As String
         Dim x As Integer = 0
 
-        Dim sRawPlayerRow As String = ""
         ' Taken once per pass, so every player saved for average ping in the same pass shares one
         ' time value.
         Dim Time1 As String = Now
@@ -179,7 +178,6 @@ Partial Public Class frmRconMax
             'the players strings are in the RawPlayerArray() from 0 to iMaxPlayerDataStrings
             'get a row into sData in this form ..  0 11 -1090.416 1116.281 54.28013 12815 station
             sData = Format(Trim(RawPlayerArray.GetValue(i)))
-            sRawPlayerRow = Format(Trim(RawPlayerArray.GetValue(i)))
 
             'check that the string is valid...
             'if len(sdata) = 0 the alldone 
@@ -258,7 +256,6 @@ Partial Public Class frmRconMax
                                 Call Calculate_Player_Average_Ping(Time1, sPlayerNumber, sGUID, sPlayerPing, sPlayerName)
 
                             End If
-                            sRawPlayerRow = sRawPlayerRow
 
                             dtPlayerList.Rows.Add(arrPlayers)
                         Else
