@@ -54,6 +54,8 @@ Public Class clsFTP
                 Do While ftpReader.Peek <> -1
                     str = ftpReader.ReadToEnd()
                     GetDir = str
+                    ftpReader.Close()
+                    ftpResponse.Close()
                     Exit Function
                 Loop
             End If
