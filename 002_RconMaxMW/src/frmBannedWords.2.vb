@@ -21,6 +21,9 @@ Public Class frmBannedWords
         ' clamped the same way against the sides.
         With Me
             'top left and size
+            .Width = PBuconWordsFormWidth
+            .Height = PBuconWordsFormHeight
+
             If PBuconWordsFormTop < My.Computer.Screen.WorkingArea.Top Then
                 PBuconWordsFormTop = 0
             ElseIf PBuconWordsFormTop + Me.Height > My.Computer.Screen.WorkingArea.Bottom Then
@@ -35,8 +38,6 @@ Public Class frmBannedWords
 
             .Top = PBuconWordsFormTop
             .Left = PBuconWordsFormLeft
-            .Width = PBuconWordsFormWidth
-            .Height = PBuconWordsFormHeight
 
             .Text = Me.Name + "      RconMax: " + sAppVer + "   (c) Example Software"
 
@@ -181,6 +182,16 @@ Public Class frmBannedWords
 
     Private Sub cmdBWordFileLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBWordFileLoad.Click
         Call Fill_Bad_Word_Array()
+        Call Fill_Bad_Word_Combo()
+    End Sub
+
+    Private Sub Fill_Bad_Word_Combo()
+        Dim i As Integer
+
+        cmbBadWords.Items.Clear()
+        For i = 0 To PBuconBadWords.GetLength(1) - 1
+            cmbBadWords.Items.Add(PBuconBadWords(0, i))  'add word to drop down list
+        Next
     End Sub
 
     Private Sub cmdDictRemoveWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDictRemoveBadWord.Click
@@ -206,6 +217,9 @@ Public Class frmBannedWords
         Call Sort_Bad_Word_Array() 'sort bad words
 
         Call Word_List_Bad_Save_To_File()	 'save bad words
+
+        Call Fill_Bad_Word_Array()
+        Call Fill_Bad_Word_Combo()
 
     End Sub
 
@@ -236,6 +250,10 @@ Public Class frmBannedWords
         If cmbBadWords.SelectedIndex = -1 Then
             Call Fill_Bad_Word_Array()
             Call Word_List_Bad_Save_To_File()	 'save bad words and type of kick to file
+            Exit Sub
+        End If
+
+        If i = -1 Then
             Exit Sub
         End If
 
