@@ -67,6 +67,8 @@ Public Class frmBannedWords
         ' keeps the English text.
         Get_Language_Data_Word_Form("English")
         Get_Language_Data_Word_Form(sUserLanguage)
+        txtPBuconWarning.Text = sPBuconWarningMessage
+        txtPBuconWarningFinal.Text = sPBuconFinalWarningMessage
         MyToolTips.AutomaticDelay = 2000
         MyToolTips.AutoPopDelay = 5000
         MyToolTips.InitialDelay = 2000
