@@ -68,7 +68,7 @@ Partial Public Class frmRconMax
         ssWebAddress.Text = "RconMax(MW)"
         ssVersion.Text = "Ver: " & sAppVer
         ' The caption holds the time at which this method ran.
-        ssTime.Text = Format(Now, "ddd dd MMM yyyy hh:mm:ss")
+        ssTime.Text = Format(Now, "ddd dd MMM yyyy HH:mm:ss")
 
         'Write Sponsore names in bottom strip
         ssSponsor1.Text = sSponsor1Text
