@@ -191,7 +191,7 @@ Partial Public Class frmRconMax
 			bGameTypeSdSpawnDelay = False
 		End If
 		If bGameTypeSdNumberLives = True Then
-			Socket_Send_Message("scr_sd_playerrespawndelay " & txtGameModeSdNumberLives.Text)
+			Socket_Send_Message("scr_sd_numlives " & txtGameModeSdNumberLives.Text)
 			txtGameModeSdNumberLives.BackColor = MyBackColour
 			bGameTypeSdNumberLives = False
 		End If
