@@ -27,8 +27,8 @@ Partial Public Class frmRconMax
     End Sub
 
     ''' <summary>
-    ''' Same digit-and-backspace filter. The public-slot subtraction relies on it to keep CDbl input
-    ''' numeric.
+    ''' Same digit-and-backspace filter. The public-slot subtraction also checks that its CDbl input
+    ''' is numeric.
     ''' </summary>
     Private Sub txtServerMaxClients_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerMaxClients.KeyPress
         Select Case e.KeyChar
@@ -43,9 +43,9 @@ Partial Public Class frmRconMax
         ' the value as changed and colours the box.
         Dc.ServerMaxClients = True
         txtServerMaxClients.BackColor = MyBackColourDataChange
-        ' CDbl throws on empty text, so the subtraction waits until both boxes hold something. The
-        ' digit-only KeyPress filter keeps typed input to whole numbers.
-        If txtServerMaxClients.Text <> "" And txtServerPrivateClients.Text <> "" Then
+        ' CDbl throws on empty or non-numeric text, so the subtraction waits until both boxes hold
+        ' numbers. The digit-only KeyPress filter keeps typed input to whole numbers.
+        If IsNumeric(txtServerMaxClients.Text) And IsNumeric(txtServerPrivateClients.Text) Then
             ' Public slots are the total minus the private slots. For example, 24 max and 4
             ' private gives 20. If private is larger than max the result goes negative, so 4 max
             ' and 8 private gives -4. The box keeps the normal colour because this value is
@@ -56,8 +56,8 @@ Partial Public Class frmRconMax
     End Sub
 
     ''' <summary>
-    ''' Same digit-and-backspace filter. The public-slot subtraction relies on it to keep CDbl input
-    ''' numeric.
+    ''' Same digit-and-backspace filter. The public-slot subtraction also checks that its CDbl input
+    ''' is numeric.
     ''' </summary>
     Private Sub txtServerPrivateClients_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtServerPrivateClients.KeyPress
         Select Case e.KeyChar
@@ -70,7 +70,7 @@ Partial Public Class frmRconMax
     Private Sub txtServerPrivateClients_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtServerPrivateClients.TextChanged
         Dc.ServerPrivateClients = True
         txtServerPrivateClients.BackColor = MyBackColourDataChange
-        If txtServerMaxClients.Text <> "" And txtServerPrivateClients.Text <> "" Then
+        If IsNumeric(txtServerMaxClients.Text) And IsNumeric(txtServerPrivateClients.Text) Then
             ' Same derivation as in the max-clients handler. Either box changing refreshes the
             ' public count.
             txtServerPublicClients.Text = CStr(CDbl(txtServerMaxClients.Text) - CDbl(txtServerPrivateClients.Text))
