@@ -535,7 +535,7 @@ Partial Public Class frmRconMax
             End If
             If bAttachmentsAssaultScope = True Then
                 ssProgress.Value += 1
-                If Not chkAttachmentsSMGScope.Checked = True Then
+                If Not chkAttachmentsAssaultScope.Checked = True Then
                     sCommand = "attach_allow_assault_acog 0"
                 Else
                     sCommand = "attach_allow_assault_acog 1"
@@ -546,7 +546,7 @@ Partial Public Class frmRconMax
             End If
             If bAttachmentsAssaultSilencer = True Then
                 ssProgress.Value += 1
-                If Not chkAttachmentsSMGSilencer.Checked = True Then
+                If Not chkAttachmentsAssaultSilencer.Checked = True Then
                     sCommand = "attach_allow_assault_silencer 0"
                 Else
                     sCommand = "attach_allow_assault_silencer 1"
@@ -580,7 +580,7 @@ Partial Public Class frmRconMax
             End If
             If bAttachmentsShotgunRedDot = True Then
                 ssProgress.Value += 1
-                If Not chkAttachmentsSMGRedDot.Checked = True Then
+                If Not chkAttachmentsShotgunRedDot.Checked = True Then
                     sCommand = "attach_allow_shotgun_reflex 0"
                 Else
                     sCommand = "attach_allow_shotgun_reflex 1"
@@ -627,7 +627,7 @@ Partial Public Class frmRconMax
 
             If bAttachmentsLMGScope = True Then
                 ssProgress.Value += 1
-                If Not chkAttachmentsSMGScope.Checked = True Then
+                If Not chkAttachmentsLMGScope.Checked = True Then
                     sCommand = "attach_allow_lmg_acog 0"
                 Else
                     sCommand = "attach_allow_lmg_acog 1"
