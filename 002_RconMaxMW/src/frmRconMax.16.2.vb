@@ -28,7 +28,7 @@ Partial Public Class frmRconMax
         If txtMessagesNewEdit.Text.Trim = "" Then
             Exit Sub
         End If
-        If bMessageEditMode = False Then
+        If bMessageEditMode = False Or lstMessagesMessage.SelectedIndex < 0 Then
             lstMessagesMessage.Items.Add(txtMessagesNewEdit.Text.Trim)
             txtMessagesNewEdit.Text = ""
             cmdMessageSave.Enabled = True
@@ -312,6 +312,10 @@ Partial Public Class frmRconMax
         Dim iTotalList As Integer = 0
         iTotalList = lstMessagesMessage.Items.Count
         iCurrentIndex = lstMessagesMessage.SelectedIndex
+        If iCurrentIndex < 0 And iTotalList > 0 Then
+            lstMessagesMessage.SelectedIndex = 0
+            iCurrentIndex = 0
+        End If
         If chkSettingsUseAdminNameAsPrefix.Checked = True And Not txtSettingsAdminName.Text = "" Then
             ' With a prefix the line goes out as "say Name:- message"; an empty admin name falls
             ' back to the plain form.
