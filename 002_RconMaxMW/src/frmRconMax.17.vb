@@ -191,7 +191,7 @@ Partial Public Class frmRconMax
         If txtMessagesNewEdit.Text.Trim = "" Then Exit Sub
 
         'IF flag set to false we are adding a new message
-        If bMessageEditMode = False Then
+        If bMessageEditMode = False Or lstMessagesMessage.SelectedIndex < 0 Then
             'ADD IT TO THE LIST
             lstMessagesMessage.Items.Add(txtMessagesNewEdit.Text.Trim)
             'CLEAR TEXT BOX
@@ -648,6 +648,10 @@ Partial Public Class frmRconMax
 
         'GET CURRENT ID
         iCurrentID = lstMessagesMessage.SelectedIndex
+        If iCurrentID < 0 Then
+            iCurrentID = 0
+            lstMessagesMessage.SelectedIndex = 0
+        End If
 
         'CHECK IF ADMIN PREFIXS IS SET IN SETTINGS
         If chkSettingsUseAdminNameAsPrefix.Checked = True And txtSettingsAdminName.Text <> "" Then
