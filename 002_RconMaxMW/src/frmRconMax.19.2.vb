@@ -573,6 +573,17 @@ Loop_Again:
             GoTo Send_Message
         End If
 
+        If bPerksSpecialGrenade Then
+            ssProgress.Value += 1
+            If chkPerksSpecialGrenade.Checked = True Then
+                sTempCall = "perk_allow_specialty_specialgrenade 1"
+            Else
+                sTempCall = "perk_allow_specialty_specialgrenade 0"
+            End If
+            bPerksSpecialGrenade = False
+            GoTo Send_Message
+        End If
+
         If bPerksRof Then
             ssProgress.Value += 1
             If chkPerksRof.Checked = True Then
