@@ -226,11 +226,13 @@ Partial Public Class frmRconMax
     Private Sub cmdGetMyIP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGetMyIP.Click
         Dim WC As New WebClient
         Try
-            ' The reply bytes are read as ASCII straight into the box. Any failure is swallowed
+            ' The reply bytes are read as ASCII straight into the box. Any failure is reported
             ' and the old text is kept.
             Me.txtMyIP.Text = Encoding.ASCII.GetString(WC.DownloadData("http://whatismyip.com/automation/n09230945.asp"))
+        Catch ex As Exception
+            MsgBox("Unable to get your IP address." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "RconMax(MW)")
+        Finally
             WC.Dispose()
-        Catch
         End Try
     End Sub
 
@@ -359,6 +361,7 @@ Partial Public Class frmRconMax
         If stg.Responding = True And bRegKeyOK = False Then
             MsgBox("PBUCON appears to have started correctly.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "RconMax(MW)")
         End If
+        stg.Dispose()
         Exit Sub
 ' Any runtime error from the connection check onward ends here. The message title names the
 ' routine through strProcCall.
