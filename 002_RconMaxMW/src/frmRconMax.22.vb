@@ -331,7 +331,7 @@ Partial Public Class frmRconMax
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.KICK.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
                         If chkRemoteAdminAllowKick.Checked Then
                             'get player name to be kicked
-                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "kick.", -1, CompareMethod.Binary) + 4)
+                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "kick.", -1, CompareMethod.Text) + 4)
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -352,7 +352,7 @@ Partial Public Class frmRconMax
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.TEMPBAN.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
                         If chkRemoteAdminAllowTempBan.Checked Then
                             'get player name to be tempbanned
-                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "tempban.", -1, CompareMethod.Binary) + 7)
+                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "tempban.", -1, CompareMethod.Text) + 7)
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -373,7 +373,7 @@ Partial Public Class frmRconMax
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.BAN.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
                         If chkRemoteAdminAllowBan.Checked Then
                             'get player name to be banned
-                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "ban.", -1, CompareMethod.Binary) + 3)
+                            sBanCallKickName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "ban.", -1, CompareMethod.Text) + 3)
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -394,7 +394,7 @@ Partial Public Class frmRconMax
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.MAP.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
                         If chkRemoteAdminAllowCallMap.Checked Then
                             'get map name
-                            sMapName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "map.", -1, CompareMethod.Binary) + 3)
+                            sMapName = sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "map.", -1, CompareMethod.Text) + 3)
                             sMapName = sMapName.Replace(Chr(34), "").Replace(vbCr, "").Replace(vbLf, "").Trim
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
@@ -409,7 +409,7 @@ Partial Public Class frmRconMax
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.KICKID.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
                         If chkRemoteAdminAllowKick.Checked Then
                             'get player id
-                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "kickid.", -1, CompareMethod.Binary) + 6))
+                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "kickid.", -1, CompareMethod.Text) + 6))
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -428,9 +428,9 @@ Partial Public Class frmRconMax
                     End If
                     'test for tempban id
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.TEMPBANID.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
-                        If chkRemoteAdminAllowKick.Checked Then
+                        If chkRemoteAdminAllowTempBan.Checked Then
                             'get player id
-                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "tempbanid.", -1, CompareMethod.Binary) + 9))
+                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "tempbanid.", -1, CompareMethod.Text) + 9))
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -449,9 +449,9 @@ Partial Public Class frmRconMax
                     End If
                     'test for ban id
                     If InStr(UCase(sDataGridViewRowNumber), "MAX.BANID.", CompareMethod.Binary) > 0 And InStr(sDataGridViewRowNumber, "ú", CompareMethod.Binary) > 0 Then
-                        If chkRemoteAdminAllowKick.Checked Then
+                        If chkRemoteAdminAllowBan.Checked Then
                             'get player id
-                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "banid.", -1, CompareMethod.Binary) + 5))
+                            iBanCallKickID = CInt(sDataGridViewRowNumber.Substring(InStrRev(sDataGridViewRowNumber, "banid.", -1, CompareMethod.Text) + 5))
                             'get remote admin callers player name
                             sPlayerName = NoColour(PBuconChatName(sDataGridViewRowNumber))
                             bRemoteAdminTrueFalse = PBucon_Admin_Player(sPlayerName)
@@ -600,6 +600,11 @@ canterrorbutwillstillrunvb:
                 MsgBoxStyle.Exclamation, "RconMax(MW) - " & sFunctionName)
 
         End Select
+
+        If dFileDataRow < lLen Then
+            dFileDataRow = dFileDataRow + 1
+        End If
+        tmrPBUCON.Enabled = True
 
 
     End Sub
