@@ -173,6 +173,7 @@ Partial Public Class frmRconMax
         Dim iRow As Integer = 0
         Dim iNo As Integer = 0
 
+        If dgvRemoteAdminApprovedPlayers.CurrentRow Is Nothing Then Return
         iRow = dgvRemoteAdminApprovedPlayers.CurrentRow.Index
 
         dgvRemoteAdminApprovedPlayers.CurrentCell = dgvRemoteAdminApprovedPlayers.Item(0, iRow)
@@ -299,6 +300,7 @@ Partial Public Class frmRconMax
         Dim i As Integer = 0
         Dim iUpperBound As Integer
 
+        If dgvPBuconPlayers.CurrentRow Is Nothing Then Return
         iRow = dgvPBuconPlayers.CurrentRow.Index
 
         If dgvPBuconPlayers.Item("GUID", iRow).Value <> "" Then
