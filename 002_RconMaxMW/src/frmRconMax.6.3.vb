@@ -197,7 +197,7 @@ Partial Public Class frmRconMax
         End If
         If bGameTypeSdNumberLives = True Then
             ' The value typed in the lives box is sent with the command string shown on this line.
-            Socket_Send_Message("scr_sd_playerrespawndelay " & txtGameModeSdNumberLives.Text)
+            Socket_Send_Message("scr_sd_numlives " & txtGameModeSdNumberLives.Text)
             txtGameModeSdNumberLives.BackColor = MyBackColour
             bGameTypeSdNumberLives = False
         End If
