@@ -28,9 +28,8 @@ Partial Public Class frmRconMax
         'Set up status bar info:
         ssWebAddress.Text = "RconMax(MW)"
         ssVersion.Text = "Ver: " & sAppVer
-        ' hh is a 12-hour clock and the pattern has no AM/PM marker, so 14:05:09 shows as
-        ' 02:05:09. The day of the month is not part of the pattern.
-        ssTime.Text = Format(Now, "ddd MMM yyyy hh:mm:ss")
+        ' HH is a 24-hour clock, so 14:05:09 shows as 14:05:09. dd is the day of the month.
+        ssTime.Text = Format(Now, "ddd dd MMM yyyy HH:mm:ss")
         ssSponsor1.Text = sSponsor1Text
         ' "x" marks an unused sponsor panel. This method only ever sets Visible to False, so once
         ' a panel is hidden it stays hidden on later resets.
