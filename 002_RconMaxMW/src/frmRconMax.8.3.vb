@@ -339,7 +339,7 @@ Partial Public Class frmRconMax
             Exit Sub
         End If
         'iF NOT IN EDIT MODE
-        If bMessageEditMode = False Then
+        If bMessageEditMode = False OrElse lstMessagesMessage.SelectedIndex < 0 Then
             'put item in current position of list box
             lstMessagesMessage.Items.Add(txtMessagesNewEdit.Text.Trim)
             ' A new message always goes to the end of the list, and the box is cleared ready for
@@ -651,6 +651,10 @@ Partial Public Class frmRconMax
         ' The selected message is sent first, and then the selection moves on, wrapping to the
         ' start after the last one. With three messages the order is 0, 1, 2, 0.
         nPos = lstMessagesMessage.SelectedIndex
+        If nPos < 0 Then
+            nPos = 0
+            lstMessagesMessage.SelectedIndex = 0
+        End If
 
         sTemp = "say " & lstMessagesMessage.SelectedItem
 
