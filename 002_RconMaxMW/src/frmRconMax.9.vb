@@ -166,6 +166,7 @@ errH:
                    "Please go to the support website " & sRconMAXWebAddress & vbNewLine & _
                    "and download the latest version. ", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "RconMax(MW)")
             Application.Exit()
+            Exit Sub
         End If
 
 
