@@ -19,6 +19,7 @@ Public Class frmSetMessages
     Dim bBut6MessageChange As Boolean = False
     Dim bBut7MessageChange As Boolean = False
     Dim bBut8MessageChange As Boolean = False
+    Private oToolTip As System.Windows.Forms.ToolTip
     Private Sub frmSetMessages_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "RconMax(MW) - Set player messages"
@@ -34,12 +35,12 @@ Public Class frmSetMessages
     End Sub
     ''' <summary>
     ''' Resets every field to the normal colour and clears all sixteen change flags. It runs at load
-    ''' and again after each save, and a new ToolTip is created on each call.
+    ''' and again after each save, and the ToolTip is created on the first call only.
     ''' </summary>
     Private Sub Set_Up_Form()
-        Dim oToolTip As System.Windows.Forms.ToolTip
-
-        oToolTip = New System.Windows.Forms.ToolTip()
+        If oToolTip Is Nothing Then
+            oToolTip = New System.Windows.Forms.ToolTip()
+        End If
 
         ' Times are in milliseconds: a tip appears after 1 second and stays for 3 seconds.
         oToolTip.AutoPopDelay = 3000
