@@ -881,10 +881,6 @@ Module modCreateConfig
         sDvarVal = "0"
         sComment = "  //Can not be set by RconMax(MW) at this time"
         sNewStr = sNewStr & sConst & sDvarString & sQuote & sDvarVal & sQuote & sComment & ControlChars.CrLf
-        sDvarString = "sv_disableClientConsole".PadRight(iPadding)
-        sDvarVal = "0"
-        sComment = "  //Can not be set by RconMax(MW) at this time"
-        sNewStr = sNewStr & sConst & sDvarString & sQuote & sDvarVal & sQuote & sComment & ControlChars.CrLf
         sDvarString = "sv_pure".PadRight(iPadding)
         If Not frmRconMax.chkServerPure.Checked Then sDvarVal = "0" Else sDvarVal = "1"
         sComment = ""
