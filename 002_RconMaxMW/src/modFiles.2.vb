@@ -87,6 +87,7 @@ Module modFiles
         sComplete = ""
         If System.IO.File.Exists(sFileName) = True Then
             oStream = New System.IO.StreamReader(sFileName)
+            Try
             Do
                 sMapData = oStream.ReadLine()
                 ' InStr gives 1 only when the line starts with "|". At end of file ReadLine
@@ -98,11 +99,15 @@ Module modFiles
                     ' The leading "|" leaves field 0 empty, so a listed line needs two more
                     ' fields. Example: "|abc|def" adds "def" padded to 13 characters, then " -
                     ' (abc)".
+                    If UBound(sText) >= 2 Then
                     sComplete = (sText(2).ToString.PadRight(13, " ") & " - (" & sText(1) & ")")
                     frmRconMax.lstMaps.Items.Add(sComplete)
+                    End If
                 End If
             Loop Until sMapData Is Nothing
+            Finally
             oStream.Close()
+            End Try
         End If
 
         Return "OK"
