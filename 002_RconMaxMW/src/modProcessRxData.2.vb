@@ -409,7 +409,7 @@ Module modProcessRxData
                         Case LCase("sv_voiceQuality")
                             ' sv_voiceQuality set to: 4
                             frmRconMax.cbServerVoiceQuallity.Text = Uval
-                            frmRconMax.txtServerReconnectLimit.BackColor = MyBackColour
+                            frmRconMax.cbServerVoiceQuallity.BackColor = MyBackColour
                             bServerVoiceQuality = False
 
                         Case LCase("scr_team_fftype")
@@ -1033,7 +1033,7 @@ Module modProcessRxData
                             Else
                                 frmRconMax.chkAttachmentsSMGScope.Checked = True
                             End If
-                            bAttachmentsSMGSilencer = False
+                            bAttachmentsSMGScope = False
 
                         Case LCase("attach_allow_smg_silencer")
                             If Uval = 0 Then
