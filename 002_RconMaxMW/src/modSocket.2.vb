@@ -87,6 +87,7 @@ ErrorHandler:
         byData = MyUdpSocket.Receive(sRemoteHost)
 
         sData = System.Text.Encoding.ASCII.GetString(byData)
+        RaiseEvent DataArrival(Parse_Received_Bytes(byData))
 
         'resest the full text string, all data will be appended to this.
         sFullTextString = ""
