@@ -26,9 +26,9 @@ Module modStats
 
         sShortDatePattern = DateTimeFormatInfo.CurrentInfo.ShortDatePattern
 
-        ' Only a short date pattern starting with MM, in either case, puts the month first. Every
+        ' Only a short date pattern starting with M, in either case, puts the month first. Every
         ' other culture gets day first.
-        If UCase(sShortDatePattern.Substring(0, 2)) = "MM" Then
+        If UCase(sShortDatePattern.Substring(0, 1)) = "M" Then
 
             sMyTime = sMonth & "/" & sDate & "/" & sYear & " " & sTime
 
