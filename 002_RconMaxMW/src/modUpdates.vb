@@ -120,6 +120,8 @@ Module modUpdates
 
 LocalErr:
 
+        If Not objWriter Is Nothing Then objWriter.Close()
+
         Select Case Err.Number
 
             ' Error 5 is reported as the update site being unreachable.
