@@ -425,6 +425,8 @@ Module modregSettings
 
     Public Sub Reg_Get_Server_Info(ByVal sServerName As String)
 
+        If RegKeyServer IsNot Nothing Then RegKeyServer.Close()
+        If RegKeyServerList IsNot Nothing Then RegKeyServerList.Close()
         RegKeyServerList = RegKeyAppRoot.CreateSubKey("Servers")
         ' CreateSubKey makes the key if the name is unknown. Its values are then missing, and the
         ' text boxes end up empty.
