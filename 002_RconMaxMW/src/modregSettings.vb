@@ -638,6 +638,9 @@ Module modregSettings
             ' Values are numbered from c0 in deduplicated order, not by their original positions.
             RegKeyPBucon.SetValue("c" & icount, sMyString)
         Next
+        For icount = myAutoCompleteStringCollection.Count To 19
+            RegKeyPBucon.SetValue("c" & icount, "")
+        Next
     End Sub
     Public Sub Reg_Get_Commands()
         Dim icount As Integer
