@@ -682,7 +682,7 @@ Partial Public Class frmRconMax
             End If
             If Dc.AttachmentsAssaultScope = True Then
                 ssProgress.Value = ssProgress.Value + 1
-                If chkAttachmentsSMGScope.Checked = False Then
+                If chkAttachmentsAssaultScope.Checked = False Then
                     sFunctions = "attach_allow_assault_acog 0"
                 Else
                     sFunctions = "attach_allow_assault_acog 1"
@@ -692,7 +692,7 @@ Partial Public Class frmRconMax
             End If
             If Dc.AttachmentsAssaultSilencer = True Then
                 ssProgress.Value = ssProgress.Value + 1
-                If chkAttachmentsSMGSilencer.Checked = False Then
+                If chkAttachmentsAssaultSilencer.Checked = False Then
                     sFunctions = "attach_allow_assault_silencer 0"
                 Else
                     sFunctions = "attach_allow_assault_silencer 1"
@@ -762,7 +762,7 @@ Partial Public Class frmRconMax
             End If
             If Dc.AttachmentsLMGScope = True Then
                 ssProgress.Value = ssProgress.Value + 1
-                If chkAttachmentsSMGScope.Checked = False Then
+                If chkAttachmentsLMGScope.Checked = False Then
                     sFunctions = "attach_allow_lmg_acog 0"
                 Else
                     sFunctions = "attach_allow_lmg_acog 1"
