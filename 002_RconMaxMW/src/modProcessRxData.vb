@@ -424,7 +424,7 @@ PlayerData:
 
                         Case LCase("sv_voiceQuality")
                             frmRconMax.cbServerVoiceQuallity.Text = Value
-                            frmRconMax.txtServerReconnectLimit.BackColor = MyBackColour
+                            frmRconMax.cbServerVoiceQuallity.BackColor = MyBackColour
                             Dc.ServerVoiceQuality = False
 
                         Case LCase("scr_team_fftype")
