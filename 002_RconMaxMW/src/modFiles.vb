@@ -284,8 +284,10 @@ BadError:
                 If c = 1 Then
                     'only add lines that start with a |
                     saONLY = sTemp.Split("|")
-                    sMapFriend = (saONLY(1).ToString.Trim.PadRight(13, " ") + " - (" & saONLY(2).ToString.Trim & ")")
-                    frmRconMax.lstMaps.Items.Add(sMapFriend)
+                    If UBound(saONLY) >= 2 Then
+                        sMapFriend = (saONLY(1).ToString.Trim.PadRight(13, " ") + " - (" & saONLY(2).ToString.Trim & ")")
+                        frmRconMax.lstMaps.Items.Add(sMapFriend)
+                    End If
                 End If
             Loop Until sTemp Is Nothing
             oRead.Close()
