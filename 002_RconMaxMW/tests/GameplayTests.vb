@@ -155,7 +155,13 @@ Public Class GameplayTests
                     Assert.Equal(1, f.lstMaps.Items.Count)
                     Harness.Click(f.cmdMapListBoth)
                     Assert.Equal(22, f.lstMaps.Items.Count)
+                    ' A line with one field after the separator is skipped.
+                    IO.File.WriteAllText(sMaps, "| Short" & vbCrLf & "| Bog Two | mp_bog2 | 24 |" & vbCrLf)
+                    Harness.Click(f.cmdMapListCustom)
+                    Assert.Equal("Bog Two       - (mp_bog2)", f.lstMaps.Items(0).ToString())
+                    Assert.Equal(2, f.lstMaps.Items.Count)
                 Finally
+                    IO.File.Delete(sMaps)
                     IO.File.Move(sMaps & ".off", sMaps)
                 End Try
             End Sub)
@@ -343,14 +349,16 @@ Public Class GameplayTests
                 Harness.Click(f.cmdWeaponsSelectAll)
                 Harness.Click(f.cmdWeaponsDeSelectAll)
                 Assert.DoesNotContain(Boxes(f.tpWeapons, "chkWeapons"), Function(c) c.Checked)
-                ' Each box is clicked; only the shotgun Red Dot ends ticked.
+                ' Each box is clicked; the shotgun Red Dot, assault scope and silencer and LMG scope end ticked.
+                Dim oOn = {f.chkAttachmentsShotgunRedDot, f.chkAttachmentsAssaultScope, f.chkAttachmentsAssaultSilencer, f.chkAttachmentsLMGScope}
                 For Each c In oAttach
-                    c.Checked = c IsNot f.chkAttachmentsShotgunRedDot
+                    c.Checked = Not oOn.Contains(c)
                     Harness.Click(c)
                 Next
                 Harness.Click(f.cmdWeaponsSend)
                 Assert.All(Weapons, Sub(w) Assert.Equal(w & "=0", w & "=" & Dvar("weap_allow_" & w)))
-                Assert.All(Attachments, Sub(a) Assert.Equal(a & "=" & If(a = "shotgun_reflex", 1, 0), a & "=" & Dvar("attach_allow_" & a)))
+                Dim sOn = {"shotgun_reflex", "assault_acog", "assault_silencer", "lmg_acog"}
+                Assert.All(Attachments, Sub(a) Assert.Equal(a & "=" & If(sOn.Contains(a), 1, 0), a & "=" & Dvar("attach_allow_" & a)))
                 Harness.Click(f.cmdWeaponsSelectAll)
                 Assert.All(Boxes(f.tpWeapons, "chkWeapons"), Sub(c) Assert.True(c.Checked))
                 Harness.Click(f.cmdWeaponsSend)

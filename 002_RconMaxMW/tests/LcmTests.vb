@@ -504,6 +504,20 @@ Public Class LcmTests
             Dim sSince = Harness.ServerLog().Substring(Harness.ServerLog().IndexOf("stdin: join 53 Mabel"))
             Assert.Equal(1, sSince.Split(ControlChars.Lf).Count(Function(l) l.Contains("rcon: onlykick ")))
             Assert.DoesNotContain("rcon: fast_restart", sSince)
+            ' An upper-case kick names its player too; a temp ban by id needs the temp ban box, not the kick box.
+            Join(f, 55, "Nell")
+            Tick(f.chkRemoteAdminAllowTempBan, False)
+            Harness.ServerInput("say Mabel MAX.KICK.nell")
+            Assert.True(Read(f, Function() Rows("C", "Mabel").Count = 3))
+            Assert.True(Sent("onlykick ""Nell"""))
+            Harness.ServerInput("say Mabel max.tempbanid.56")
+            Assert.True(Read(f, Function() Rows("C", "Mabel").Count = 4))
+            Assert.DoesNotContain("rcon: kick ", Harness.ServerLog().Substring(Harness.ServerLog().IndexOf("stdin: join 53 Mabel")))
+            ' A row that fails is reported and the log is still read on the timer.
+            Dim iBoxes As Integer = Harness.Messages.Count
+            Harness.ServerInput("say Mabel max.kickid.x")
+            Assert.True(Read(f, Function() Harness.Messages.Count > iBoxes))
+            Assert.True(f.tmrPBUCON.Enabled)
         End Sub)
     End Sub
 
@@ -526,6 +540,8 @@ Public Class LcmTests
             Assert.Matches("\|J\|57\| Nia\| \|\|[0-9a-f]{32}\n", sArchive)
             Dim sStats = IO.File.ReadAllLines(modGlobal.sLocalFolderForServer & "stats_127.0.0.1_" & Harness.ServerPort & ".csv")
             Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d:\d\d\|QP\|\d+$", sStats.Last())
+            ' The tests run in en-US (test.sh), whose short dates put the month first.
+            Assert.StartsWith(Format(Now, "MM/dd/yyyy"), sStats.Last())
         End Sub)
     End Sub
 

@@ -435,6 +435,12 @@ Public Class PlayersMessagesTests
                 Harness.Click(f.cmdMessageDelete)
                 Harness.Click(f.cmdMessageSave)
                 Assert.Equal("^2a|d|c", DbMessages("Edits"))
+                ' A double-click with no message selected adds the text as a new message.
+                f.lstMessagesMessage.SelectedIndex = -1
+                Raise(f.lstMessagesMessage, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+                f.txtMessagesNewEdit.Text = "e"
+                Harness.Click(f.cmdMessageNewEdit)
+                Assert.Equal("^2a|d|c|e", DbMessages("Edits"))
                 f.txtMessagesGroupNew.Text = "EDITS"
                 Harness.Click(f.cmdMessageGroupAdd)
                 Assert.Equal("Message group already exists.", Harness.Messages.Last())
@@ -451,8 +457,9 @@ Public Class PlayersMessagesTests
             Dim f = Online()
             f.chkSettingsUseAdminNameAsPrefix.Checked = False
             Try
+                ' No message selected: the first is said first.
                 AddGroup(f, "Rotation", "one", "two")
-                f.lstMessagesMessage.SelectedIndex = 0
+                f.lstMessagesMessage.SelectedIndex = -1
                 f.tbAutoMessage.Value = 20
                 Assert.Equal("20", f.txtMessageAutoFrequency.Text)
                 f.chkMessagesAutoSend.Checked = True

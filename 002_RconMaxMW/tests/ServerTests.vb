@@ -279,6 +279,10 @@ Public Class ServerTests
                        Harness.PumpUntil(Function() f.txtServerMaxClients.Text <> "")
                        Harness.Pump(1000)
                        Dim sOld As String = f.txtServerMaxClients.Text
+                       ' Pasted text that is no number leaves the public slots as they are.
+                       Dim sPublic As String = f.txtServerPublicClients.Text
+                       f.txtServerMaxClients.Text = "2x"
+                       Assert.Equal(sPublic, f.txtServerPublicClients.Text)
                        Retype(f.txtServerMaxClients, "20")
                        Dim iMark = Mark()
                        Harness.Click(f.cmdServerGeneralSend)

@@ -194,6 +194,7 @@ Public Class ToolsTests
                 Dim f = Harness.Main()
                 Dim sLog As String = StandInLog()
                 f.txtConnectRconPassword.Text = "cfgsecret" : f.txtConnectServerPort.Text = "28999"
+                f.chkServerDissableClientConsole.Checked = True
                 Harness.Click(f.cmdCreateConfigServer)
                 Harness.Click(f.cmdCreateConfigPlayers)
                 Harness.Click(f.cmdCreateConfigWeapons)
@@ -203,6 +204,8 @@ Public Class ToolsTests
                 Dim sServer As String = IO.File.ReadAllText(sLocalFolderForServer & "server.cfg")
                 Assert.Matches("set rcon_password +""cfgsecret""", sServer)
                 Assert.Matches("set net_port +""28999""", sServer)
+                Assert.Matches("sv_disableClientConsole +""1""", sServer)
+                Assert.DoesNotMatch("sv_disableClientConsole +""0""", sServer)
                 ' My CP: the default files, from the data file.
                 IO.File.Delete(sMyDocMaxFolder & "playercontrol.cfg")
                 Harness.Click(f.cmdCpCreateConfigs)
