@@ -88,25 +88,25 @@ Module modFiles
         If System.IO.File.Exists(sFileName) = True Then
             oStream = New System.IO.StreamReader(sFileName)
             Try
-            Do
-                sMapData = oStream.ReadLine()
-                ' InStr gives 1 only when the line starts with "|". At end of file ReadLine
-                ' returns Nothing and InStr gives 0, so that last pass adds nothing before the
-                ' loop ends.
-                iLineCount = InStr(1, sMapData, "|")
-                If iLineCount = 1 Then
-                    sText = sMapData.Split("|")
-                    ' The leading "|" leaves field 0 empty, so a listed line needs two more
-                    ' fields. Example: "|abc|def" adds "def" padded to 13 characters, then " -
-                    ' (abc)".
-                    If UBound(sText) >= 2 Then
-                    sComplete = (sText(2).ToString.PadRight(13, " ") & " - (" & sText(1) & ")")
-                    frmRconMax.lstMaps.Items.Add(sComplete)
+                Do
+                    sMapData = oStream.ReadLine()
+                    ' InStr gives 1 only when the line starts with "|". At end of file ReadLine
+                    ' returns Nothing and InStr gives 0, so that last pass adds nothing before the
+                    ' loop ends.
+                    iLineCount = InStr(1, sMapData, "|")
+                    If iLineCount = 1 Then
+                        sText = sMapData.Split("|")
+                        ' The leading "|" leaves field 0 empty, so a listed line needs two more
+                        ' fields. Example: "|abc|def" adds "def" padded to 13 characters, then " -
+                        ' (abc)".
+                        If UBound(sText) >= 2 Then
+                            sComplete = (sText(2).ToString.PadRight(13, " ") & " - (" & sText(1) & ")")
+                            frmRconMax.lstMaps.Items.Add(sComplete)
+                        End If
                     End If
-                End If
-            Loop Until sMapData Is Nothing
+                Loop Until sMapData Is Nothing
             Finally
-            oStream.Close()
+                oStream.Close()
             End Try
         End If
 
