@@ -48,9 +48,7 @@ Public Class frmBannedWords
         Call Fill_Bad_Word_Array()
 
         ' Dimension 1 holds one column per word; row 0 is the word and row 1 is its action.
-        For i = 0 To PBuconBadWords.GetLength(1) - 1
-            cmbBadWords.Items.Add(PBuconBadWords(0, i))  'add word to drop down list
-        Next
+        Call Fill_Bad_Word_Combo()
 
         ' Only the first two action types are offered. The index in this combo is later used as an
         ' index into PBuconBadWordActionTypes, so the two must stay in the same order.

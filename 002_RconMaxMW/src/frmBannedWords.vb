@@ -67,8 +67,6 @@ Public Class frmBannedWords
         ' keeps the English text.
         Get_Language_Data_Word_Form("English")
         Get_Language_Data_Word_Form(sUserLanguage)
-        txtPBuconWarning.Text = sPBuconWarningMessage
-        txtPBuconWarningFinal.Text = sPBuconFinalWarningMessage
         MyToolTips.AutomaticDelay = 2000
         MyToolTips.AutoPopDelay = 5000
         MyToolTips.InitialDelay = 2000
@@ -520,8 +518,6 @@ Public Class frmBannedWords
                     Case "gbPBuconLogReadFreq" : gbPBuconLogReadFreq.Text = sText
                     Case "lblPBuconSeconds" : lblPBuconSeconds.Text = sText
                     Case "chkPBUCONCloseOnExit" : chkPBUCONCloseOnExit.Text = sText
-                    Case "txtPBuconWarningFinal" : txtPBuconWarningFinal.Text = sText
-                    Case "txtPBuconWarning" : txtPBuconWarning.Text = sText
                     Case "tpBwWordLists" : tpBwWordLists.Text = sText
                     Case "tpBwSettings" : tpBwSettings.Text = sText
                     Case "rbBannedWordsKick" : rbBannedWordsKick.Text = sText

@@ -72,8 +72,6 @@ ErrorHandler:
 
         On Error GoTo ErrorHandler
 
-        Dim byData() As Byte
-        Dim sData As String
         Dim sRemoteHost As IPEndPoint
         Dim sProcName As String
         Dim sFullTextString As String
@@ -83,11 +81,6 @@ ErrorHandler:
 
         'start the process of waiting for data - remote host any port 0
         sRemoteHost = New IPEndPoint(IPAddress.Any, 0)
-
-        byData = MyUdpSocket.Receive(sRemoteHost)
-
-        sData = System.Text.Encoding.ASCII.GetString(byData)
-        RaiseEvent DataArrival(Parse_Received_Bytes(byData))
 
         'resest the full text string, all data will be appended to this.
         sFullTextString = ""

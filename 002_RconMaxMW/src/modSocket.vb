@@ -77,9 +77,6 @@ LocalErr:
         Dim sSource As String = "Get_Server_Data"
 
         Dim ipEndPoint As New System.Net.IPEndPoint(System.Net.IPAddress.Any, 0)
-        Dim pass As Byte() = MyUdpSocket.Receive(ipEndPoint)
-        Dim theMessage As String = System.Text.Encoding.ASCII.GetString(pass)
-        RaiseEvent DataArrival(Parse_Received_Bytes(pass))
         Dim sRxData As String
         Dim ReceivedBytes() As Byte
 
