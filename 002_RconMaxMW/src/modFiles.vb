@@ -395,7 +395,7 @@ err: 'if error close file
                 lColumn2 = sLineRead.Split("|")
                 If lColumn2(0).ToString.Trim <> "" And _
                           oArrayListValidTypes.Contains(lColumn2(1).ToString.Trim) Then
-                    If lBadWordsAll(i1).ToString.Trim <> "" Then
+                    If sLineRead <> "" Then
                         If i1 = 0 Then
                             ' ReDim Preserve can only change the last dimension, which is why
                             ' words run along dimension 1 and the word/action pair along dimension
@@ -468,7 +468,7 @@ err: 'if error close file
         For Each sLineRead In lBadWordsAll
             sLineRead = sLineRead.Trim
             If sLineRead.Trim.Length > 1 Then 'ignore word if 1 chr or less
-                If lBadWordsAll(i).ToString.Trim <> "" Then
+                If sLineRead <> "" Then
                     If i = 0 Then
                         ReDim modGlobal.PBuconGoodWords(i)
                     Else
