@@ -260,11 +260,12 @@ Partial Public Class frmRconMax
         End Select
     End Sub
     Private Sub tvFtpDir_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvFtpDir.AfterSelect
-
+        tvFtpDir_Click(sender, e)
     End Sub
     ''' <summary>
-    ''' Any click in the tree hides the editor and the screenshot and disables saving, even if the
-    ''' selection does not change.
+    ''' Any click in the tree, even if the selection does not change, and any new selection, such
+    ''' as one made with the keys, hides the editor and the screenshot and disables saving, so Save
+    ''' writes only to the file that was opened.
     ''' </summary>
     Private Sub tvFtpDir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tvFtpDir.Click
         txtFtpFileEdit.Visible = False
