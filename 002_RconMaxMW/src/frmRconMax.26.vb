@@ -169,7 +169,8 @@ Partial Public Class frmRconMax
 
             Case "UNIX"
                 For Each sPhrase In AllResults
-                    If sPhrase = Chr(10) Then
+                    ' A line of fewer than five columns, such as "total 12", is no entry.
+                    If sPhrase = Chr(10) Or Not System.Text.RegularExpressions.Regex.IsMatch(sPhrase, "^\s*(\S+\s+){4}") Then
                         'Do Nothing
                     Else
                         Dim i As Integer = 0
@@ -222,10 +223,9 @@ Partial Public Class frmRconMax
                         X = InStr(1, sResult, " ")
                         sResult = sResult.Remove(0, X).Trim
 
-                        ' Directories are recognised only by the size 4096, so any entry of
-                        ' exactly that size becomes a dir node and everything else is treated as a
-                        ' file.
-                        If sPhrase2 = "4096" Then
+                        ' Directories are recognised by the "d" that starts their permissions,
+                        ' e.g. "drwxr-xr-x"; everything else is treated as a file.
+                        If sPhrase.Trim.StartsWith("d") Then
                             FTPtreeAddNode(myNode, sResult, "dir")
                         Else
 
