@@ -198,7 +198,7 @@ Partial Public Class frmRconMax
 
 
     Private Sub COD4RunToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles COD4RunToolStripMenuItem.Click
-        Call Me.menuRunCOD4ConnectPriate_Click(Me, e)
+        Call Me.menuRunCOD4_Click(Me, e)
     End Sub
 
 
