@@ -231,11 +231,16 @@ Public Class frmBannedWords
         End If
 
         cmbBadWords.Items.Add(cmbBadWords.Text)
+        ' The word takes the action shown in the type box, as the loader keeps no word without one.
+        ReDim Preserve PBuconBadWords(1, PBuconBadWords.GetLength(1))
+        PBuconBadWords(0, PBuconBadWords.GetLength(1) - 1) = cmbBadWords.Text
+        PBuconBadWords(1, PBuconBadWords.GetLength(1) - 1) = cmbBadWordType.Text
 
         Call Sort_Bad_Word_Array()
 
         Call Word_List_Bad_Save_To_File()  'save changes
         Call Fill_Bad_Word_Array() 'resort changed array
+        Call Fill_Bad_Word_Combo()
 
     End Sub
 
