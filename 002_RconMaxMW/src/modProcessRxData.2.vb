@@ -25,6 +25,8 @@ Module modProcessRxData
         ' Used only as the found flag of the map search.
         Dim Send_Reply As Boolean
 
+        On Error GoTo errorHandler
+
         Ucmd = ""
         Uval = ""
         Punkbuster_ServerAdmin_Player_Info = ""
@@ -38,8 +40,7 @@ Module modProcessRxData
         ' Each pass must take exactly one item off the head of lstMessageQ. The first two cases
         ' remove it themselves, and every Case Else path ends at Next_Queue_Item, so the loop
         ' always shrinks. A path that skipped the removal would spin on the same item forever. If
-        ' handling an item throws, the item stays at index 0 and the next call meets it first
-        ' again.
+        ' handling an item throws, errorHandler removes it, so the next call does not meet it again.
         While frmRconMax.lstMessageQ.Items.Count > 0
             ' The raw line is kept; the Trim in the Select is used only for matching the fixed
             ' replies.
@@ -1795,6 +1796,13 @@ Next_Queue_Item:
                     frmRconMax.lstMessageQ.Items.RemoveAt(0)
             End Select
         End While
+        Exit Sub
+
+errorHandler:
+        ' A value that does not convert, such as an empty one, ends the pass here. The line is
+        ' removed so the queue drains, and the lines behind it wait for the next call.
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "RconMax(MW)")
+        frmRconMax.lstMessageQ.Items.RemoveAt(0)
     End Sub
 
 End Module
