@@ -330,6 +330,15 @@ Public Class LcmTests
             Assert.Equal({"smeg", "frak"}, Enumerable.Range(0, modGlobal.PBuconBadWords.GetLength(1)).Select(Function(i) CStr(modGlobal.PBuconBadWords(0, i))))
             Assert.Equal({"KI", "CW"}, Enumerable.Range(0, modGlobal.PBuconBadWords.GetLength(1)).Select(Function(i) CStr(modGlobal.PBuconBadWords(1, i))))
             Assert.Equal({"fraktal", "smegma"}, modGlobal.PBuconGoodWords.Cast(Of String))
+            ' Blank lines before and among the words are skipped, and nothing of the last load stays.
+            IO.File.WriteAllText(modGlobal.sWordFileBad, vbLf & "smeg|KI" & vbLf & vbLf & "frak|CW" & vbLf)
+            IO.File.WriteAllText(modGlobal.sWordFileGood, vbLf & "smegma" & vbLf & vbLf & "fraktal" & vbLf)
+            modGlobal.PBuconBadWords = New Object(,) {{"old", "old", "old"}, {"KI", "KI", "KI"}}
+            modGlobal.PBuconGoodWords = New Object() {"old", "old", "old"}
+            modFiles.Word_List_Bad_Get_From_File()
+            modFiles.Word_List_Good_Get_From_File()
+            Assert.Equal({"smeg", "frak"}, Enumerable.Range(0, modGlobal.PBuconBadWords.GetLength(1)).Select(Function(i) CStr(modGlobal.PBuconBadWords(0, i))))
+            Assert.Equal({"smegma", "fraktal"}, modGlobal.PBuconGoodWords.Cast(Of String))
         End Sub)
     End Sub
 

@@ -66,18 +66,20 @@ Public Class ToolsTests
     End Function
 
     ''' <summary>Starts Debian's pyftpdlib on ROOT for user u, password p; returns the process and its port.</summary>
-    Private Shared Function Ftp(ByVal sRoot As String, ByRef iPort As Integer, Optional ByVal bWindows As Boolean = False) As Process
+    Private Shared Function Ftp(ByVal sRoot As String, ByRef iPort As Integer, Optional ByVal bWindows As Boolean = False, Optional ByVal bTotal As Boolean = False) As Process
         iPort = FreePort()
         Dim oStart As New ProcessStartInfo("/usr/bin/python3", String.Format("-m pyftpdlib -i 127.0.0.1 -p {0} -w -d ""{1}"" -u u -P p", iPort, sRoot))
-        If bWindows Then
+        If bWindows Or bTotal Then
             ' No FTP server here lists as Windows (IIS) does: a test double, pyftpdlib with only its
-            ' listing lines in that format, "MM-DD-YY  HH:MMAM  <DIR>|size  name".
+            ' listing lines in that format, "MM-DD-YY  HH:MMAM  <DIR>|size  name". With bTotal it
+            ' lists as pyftpdlib does, after a "total" line, as "ls -l" and some servers do.
             Dim sScript As String = sRoot & ".py"
             IO.File.WriteAllText(sScript, String.Join(vbLf, {
                 "from pyftpdlib import authorizers as A,handlers as H,servers as S,filesystems as F",
                 "import os,sys,time",
                 "class D(F.AbstractedFS):",
                 " def format_list(s,d,ns,ignore_err=True):",
+                If(bTotal, "  yield b'total 8\r\n';yield from F.AbstractedFS.format_list(s,d,ns,ignore_err);return", ""),
                 "  for n in ns:",
                 "   p=os.path.join(d,n);t=os.stat(p)",
                 "   yield (time.strftime('%m-%d-%y  %I:%M%p',time.localtime(t.st_mtime))+('       <DIR>          ' if os.path.isdir(p) else ' %20d '%t.st_size)+n+'\r\n').encode()",
@@ -124,10 +126,12 @@ Public Class ToolsTests
         Dim sRoot As String = Temp("ftp")
         IO.Directory.CreateDirectory(sRoot & "/main") : IO.Directory.CreateDirectory(sRoot & "/pb/svss")
         IO.File.WriteAllText(sRoot & "/main/server.cfg", "set sv_hostname ""Old""")
+        IO.File.WriteAllBytes(sRoot & "/main/big.cfg", New Byte(4095) {})
         IO.File.WriteAllBytes(sRoot & "/game.bin", New Byte(99) {})
         Call New Drawing.Bitmap(4, 4).Save(sRoot & "/pb/svss/shot.png", Drawing.Imaging.ImageFormat.Png)
         Dim iPort As Integer
-        Dim oFtp As Process = Ftp(sRoot, iPort)
+        ' The listing opens with a "total" line, which is no entry.
+        Dim oFtp As Process = Ftp(sRoot, iPort, bTotal:=True)
         Try
             Harness.Ui(
                 Sub()
@@ -142,11 +146,16 @@ Public Class ToolsTests
                     Open(f, oHost)
                     Assert.Equal({"game.bin (100 bytes)", "main", "pb"}, Names(oHost))
                     Open(f, Child(oHost, "main"))
+                    ' A file of 4096 bytes is a file, as its listing line says.
+                    Assert.Equal("file", Child(Child(oHost, "main"), "big.cfg").Tag)
                     Open(f, Child(Child(oHost, "main"), "server.cfg"))
                     Assert.Equal("set sv_hostname ""Old""", f.txtFtpFileEdit.Text)
                     f.txtFtpFileEdit.Text = "set sv_hostname ""New"""
                     Harness.Click(f.cmdFtpSaveFile)
                     Assert.Equal("set sv_hostname ""New""", IO.File.ReadAllText(sRoot & "/main/server.cfg"))
+                    ' Another node chosen with the keys ends the edit: Save can't write the text there.
+                    f.tvFtpDir.SelectedNode = oHost
+                    Assert.False(f.cmdFtpSaveFile.Enabled)
                     Dim oPb As TreeNode = Child(oHost, "pb")
                     Open(f, oPb)
                     Open(f, oPb.Nodes(0))
