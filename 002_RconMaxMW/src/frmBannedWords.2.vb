@@ -230,8 +230,8 @@ Public Class frmBannedWords
             Exit Sub
         End If
 
-        cmbBadWords.Items.Add(cmbBadWords.Text)
-        ' The word takes the action shown in the type box, as the loader keeps no word without one.
+        ' The word goes into the array with the action shown in the type box, as the loader keeps
+        ' no word without one. The combo is refilled from the array, so its indexes match.
         ReDim Preserve PBuconBadWords(1, PBuconBadWords.GetLength(1))
         PBuconBadWords(0, PBuconBadWords.GetLength(1) - 1) = cmbBadWords.Text
         PBuconBadWords(1, PBuconBadWords.GetLength(1) - 1) = cmbBadWordType.Text
